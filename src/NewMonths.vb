@@ -1,0 +1,143 @@
+Option Strict Off
+
+Imports System.Data
+Imports System.Data.OleDb
+
+Friend Class NewMonths
+	Inherits System.Windows.Forms.Form
+    Dim IsDispPL As Boolean
+    Dim IsNew As Boolean
+    Dim mg As String
+	Private Sub frmAddNewMonthCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        CurDate = Now
+        ShowMC()
+
+    End Sub
+    Private Sub ShowMC()
+        cmd = New OleDbCommand("select distinct(ColMonth) AS DMON, Format([ColMonth],'MM-YYYY') AS DCMON from CMonSubs order by ColMonth desc", cn)
+        Dim dr As OleDbDataReader = cmd.ExecuteReader
+        Dim dt As New System.Data.DataTable
+        dt.Load(dr)
+        DG.DataSource = dt
+
+        DG.Columns("DMON").Visible = False
+        DG.Columns("DCMON").HeaderText = "Month"
+        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddNewMonth.Click
+        Dim CurMonth As Date
+        Dim PMSubs As Double
+        ReOpenCon(cn)
+
+        ' A month is added only once. Matching on month and year alone makes any day of that month
+        ' count as a duplicate.
+        cmd = New OleDbCommand("Select count(colmonth) from CMonSubs where month(colmonth)=" & Month(DTPCollMonth.Value) & " and Year(ColMonth)=" & Year(DTPCollMonth.Value), cn)
+        If cmd.ExecuteScalar > 0 Then
+            MsgBox("This month is already added", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+
+        CurMonth = DTPCollMonth.Value
+        ReOpenCon(cn)
+        cmd = New OleDbCommand("select * from PartyDetails", cn)
+        Dim dr As OleDbDataReader = cmd.ExecuteReader
+        Dim dt As New DataTable
+        dt.Load(dr)
+        PB.Minimum = 1
+        PB.Maximum = dt.Rows.Count
+        Dim cmdT As New OleDbCommand
+        For i As Integer = 0 To dt.Rows.Count - 1
+            Me.Cursor = Cursors.WaitCursor
+
+            cmdT = New OleDbCommand("INSERT INTO CMonSubs (PartyUniqueId,ColMonth,Subscription)  values(@PartyUniqueId,@ColMonth,@Subscription)", cn)
+            PMSubs = ComputeSubs(CDate(Format(CurMonth, "dd-MMM-yyyy")), CInt(dt.Rows(i)("PartyUniqueId")), CInt(dt.Rows(i)("MonthlyCharges")))
+            With cmdT.Parameters
+                .AddWithValue("PartyUniqueId", dt.Rows(i)("PartyUniqueId"))
+                ' This stores the picked day, not the 1st. The check above and the delete below
+                ' match only month and year.
+                .AddWithValue("ColMonth", Format(CurMonth, "dd-MMM-yyyy"))
+                .AddWithValue("Subscription", PMSubs)
+            End With
+            cmdT.ExecuteNonQuery()
+            PB.Value = i + 1
+            Me.Refresh()
+            lblStatus.Text = "Work in Progress (" & i & "/" & dt.Rows.Count & ") Please Wait"
+
+        Next
+        Me.Cursor = Cursors.Default
+        lblStatus.Text = "Finished"
+        ShowMC()
+
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Removes every charge in the picked month, so that month can be added again.
+        cmd = New OleDbCommand("delete from CMonSubs where year(ColMonth)=" & Year(DTPCollMonth.Value) & " and month(colmonth)=" & Month(DTPCollMonth.Value), cn)
+        cmd.ExecuteNonQuery()
+        ShowMC()
+    End Sub
+    ''' <summary>
+    ''' Prorates a monthly charge over the days the customer was connected. Example: 300 a month,
+    ''' connected 15 of 30 days, gives 300 * 15 / 30 = 150.
+    ''' </summary>
+    Public Function ComputeSubs(ByVal CurMonth As Date, ByVal CUID As Integer, ByVal PMSubs As Integer) As Double
+        Dim EndDate As Date, SubsCol As Double, CurrentDate As Date, TotDays As Integer, Curnew As Double, I As Date
+        SubsCol = 0
+        CurrentDate = CurMonth
+        Curnew = PMSubs
+
+        I = DateSerial(Year(CurrentDate), Month(CurrentDate), 1)
+
+        ' Day 0 of the next month is the last day of this month, so a 30-day month gives TotDays =
+        ' 30.
+        EndDate = DateSerial(Year(CurrentDate), Month(CurrentDate) + 1, 0)
+
+        TotDays = 1 + DateDiff(DateInterval.Day, I, EndDate)
+
+        cmd = New OleDbCommand("select min(ConDate) from tblCabCon where PartyUniqueid=" & CUID, cn)
+        ReOpenCon(cn)
+        ' If the first connection falls after the 1st, days before it are never counted.
+        If cmd.ExecuteScalar > I Then
+            cmd = New OleDbCommand("select min(ConDate) from tblCabCon where PartyUniqueid=" & CUID, cn)
+            I = cmd.ExecuteScalar
+        End If
+        Dim CurState As String
+        Dim iDisc As Integer = 0
+        Dim AvgCon As Integer = 0
+
+        While I <= EndDate
+            ' On each day, the newest record (highest connectionid) dated on or before it decides
+            ' the state. Access reads # dates month-first, and Replace turns a '-' date separator
+            ' into '/'.
+            cmd = New OleDbCommand("select Top 1 ConType from tblCabCon where PartyUniqueid=" & CUID & " and ConDate<=#" & Replace(Format(I, "MM/dd/yyyy"), "-", "/") & "# order by connectionid desc", cn)
+            CurState = cmd.ExecuteScalar
+            If CurState = "DisConnected" Then
+                iDisc = iDisc + 1
+            ElseIf CurState = " " Then
+                iDisc = iDisc + 1
+            ElseIf CurState = "New" Then
+                AvgCon = AvgCon + 1
+            ElseIf CurState = "Reconnect" Then
+                AvgCon = AvgCon + 1
+            End If
+            I = DateAdd(DateInterval.Day, 1, I)
+        End While
+        ' With no counted days, SubsCol stays 0.
+        If (AvgCon + iDisc) > 0 Then
+            SubsCol = Curnew * AvgCon / TotDays
+        End If
+        Return Math.Round(SubsCol, 0)
+
+    End Function
+    Private Sub DG_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        ' A row click sets the picker to that month, so Add and Delete then act on it.
+        DTPCollMonth.Value = DG("DCMon", e.RowIndex).Value
+        IsDispPL = True
+        IsDispPL = False
+    End Sub
+    Private Sub DG_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellContentClick
+
+    End Sub
+End Class
