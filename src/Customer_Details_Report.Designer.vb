@@ -112,7 +112,7 @@ Partial Class Customer_Details_Report
         Me.DGArea.DefaultCellStyle = DataGridViewCellStyle8
         Me.DGArea.Location = New System.Drawing.Point(12, 35)
         Me.DGArea.Name = "DGArea"
-        Me.DGArea.ReadOnly = True
+        Me.DGArea.ReadOnly = False
         Me.DGArea.RowHeadersVisible = False
         Me.DGArea.Size = New System.Drawing.Size(279, 291)
         Me.DGArea.TabIndex = 78
@@ -143,7 +143,7 @@ Partial Class Customer_Details_Report
         Me.DGStatus.DefaultCellStyle = DataGridViewCellStyle2
         Me.DGStatus.Location = New System.Drawing.Point(12, 366)
         Me.DGStatus.Name = "DGStatus"
-        Me.DGStatus.ReadOnly = True
+        Me.DGStatus.ReadOnly = False
         Me.DGStatus.RowHeadersVisible = False
         Me.DGStatus.Size = New System.Drawing.Size(279, 193)
         Me.DGStatus.TabIndex = 79

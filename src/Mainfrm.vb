@@ -117,6 +117,7 @@ Public Class Mainfrm
             CD.ShowDialog()
             ' An empty file name ends the handler before anything is sent to the server.
             If CD.FileName = "" Then Exit Sub
+            ReOpenCon(cn)
             With cmd
                 .Connection = cn
                 .CommandText = "RESTORE DATABASE CableCustDB " & _

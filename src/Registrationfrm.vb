@@ -77,12 +77,12 @@ CheckKey:
 	
 	Private Sub cmdTrail_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdContTrail.Click
 		Dim y As Integer
-		If Format(Now, "dd-MMM-yyyy") = decrypt(GetSetting("cabsysreg", "Anumathi", "kadasithathi", encrypt(Format(Now, "dd-MMM-yyyy")))) Then
-			SaveSetting("cabsysreg", "Anumathi", "kadasithathi", encrypt(Format(Now, "dd-MMM-yyyy")))
+		If Format(Now, "dd-MMM-yyyy") = DecEnc.decrypt(GetSetting("cabsysreg", "Anumathi", "kadasithathi", DecEnc.encrypt(Format(Now, "dd-MMM-yyyy")))) Then
+			SaveSetting("cabsysreg", "Anumathi", "kadasithathi", DecEnc.encrypt(Format(Now, "dd-MMM-yyyy")))
 		Else
-			y = decrypt(GetSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", encrypt(0)))
-			SaveSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", encrypt(y + 1))
-			SaveSetting("cabsysreg", "Anumathi", "kadasithathi", encrypt(Format(Now, "dd-MMM-yyyy")))
+			y = DecEnc.decrypt(GetSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", DecEnc.encrypt(0)))
+			SaveSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", DecEnc.encrypt(y + 1))
+			SaveSetting("cabsysreg", "Anumathi", "kadasithathi", DecEnc.encrypt(Format(Now, "dd-MMM-yyyy")))
 		End If
 		SaveSetting("cabsysreg", "Anumathi", "urimaikarar", "சோதனை உரிமம்")
 		SaveSetting("cabsysreg", "Anumathi", "kadaiperu", "பதிவு செய்யப்படாதது")
@@ -113,8 +113,8 @@ CheckKey:
 			TP = GetSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", 0)
 
 
-			If decrypt(GetSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", encrypt(20))) <= 20 Then
-				cmdContTrail.Text = " Continue &Trail(" & 20 - decrypt(GetSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", encrypt(0))) & ")"
+			If DecEnc.decrypt(GetSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", DecEnc.encrypt(20))) <= 20 Then
+				cmdContTrail.Text = " Continue &Trail(" & 20 - DecEnc.decrypt(GetSetting("cabsysreg", "Anumathi", "LDBMathirikalamN", DecEnc.encrypt(0))) & ")"
 			Else
 				cmdContTrail.Enabled = False
 			End If

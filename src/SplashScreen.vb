@@ -4,7 +4,7 @@ Public NotInheritable Class SplashScreen
         lblCompanyName.BackColor = Color.Transparent
         lblUsername.BackColor = Color.Transparent
         ' Each label shows its default text when the saved setting has not been written yet.
-        lblUsername.Text = GetSetting("windowsXPsys", "Anumathi", "urimaikarar", "சோதனை உரிமம்")
-        lblCompanyName.Text = GetSetting("windowsXPsys", "Anumathi", "kadaiperu", "பதிவு செய்யப்படாதது")
+        lblUsername.Text = GetSetting("cabsysreg", "Anumathi", "urimaikarar", "சோதனை உரிமம்")
+        lblCompanyName.Text = GetSetting("cabsysreg", "Anumathi", "kadaiperu", "பதிவு செய்யப்படாதது")
     End Sub
 End Class
