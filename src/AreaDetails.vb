@@ -73,7 +73,7 @@ Friend Class AreaDetails
             MsgBox("Area Name cannot be empty", MsgBoxStyle.Critical)
             Exit Sub
         End If
-        ' IsNew chooses between insert and update. Only cmdNew sets it, and cmdCancel clears it.
+        ' IsNew chooses between insert and update. cmdNew sets it; a save and cmdCancel clear it.
         If IsNew = True Then
             Cmd = New OleDbCommand("INSERT INTO areadetails (AreaCode,AreaName,Staff_id)  values(@AreaCode,@AreaName,@Staff_id)", cn)
         Else
@@ -91,6 +91,7 @@ Friend Class AreaDetails
             If IsNew = False Then .AddWithValue("AreaCode", Me.txtAreaNo.Text)
         End With
         Cmd.ExecuteNonQuery()
+        IsNew = False
 
         ShowAreaList()
         MsgBox("Updated", MsgBoxStyle.Information)

@@ -11,7 +11,7 @@ CREATE TABLE Staff_Details (Staff_Id Integer PRIMARY KEY, Staff_Name Text, Sex T
   Qualification Text, Guardian_name Text, Add1 Text, Add2 Text, City Text, Pincode Text, Conduct_No Text,
   IsActive Number);
 -- AreaNo is the area's number under the name that the delete and the customers use.
-CREATE TABLE AreaDetails (AreaCode Integer PRIMARY KEY, AreaName Text, Staff_Id Number, AreaNo AS (AreaCode));
+CREATE TABLE AreaDetails (AreaCode Integer PRIMARY KEY, AreaName Text, Staff_Id Number, AreaNo Integer AS (AreaCode));
 CREATE TABLE PartyDetails (PartyUniqueId Integer PRIMARY KEY, PartyId Number, AreaNo Number, PartyName Text,
   MonthlyCharges Number, DepositCollected Number, OpeningBalance Number DEFAULT 0);
 CREATE TABLE tblCabCon (ConnectionId Integer PRIMARY KEY AUTOINCREMENT, PartyUniqueId Number, ConDate DateTime, ConType Text);

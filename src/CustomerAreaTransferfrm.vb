@@ -130,7 +130,7 @@ Public Class CustomerAreaTransferfrm
 
         ' Header clicks report RowIndex -1.
         If e.RowIndex < 0 Then Exit Sub
-        DisplayRec(DG.Item("UId", e.RowIndex).Value)
+        DisplayRec(DG.Item("UID", e.RowIndex).Value)
 
 
     End Sub

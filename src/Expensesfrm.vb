@@ -198,11 +198,11 @@ Friend Class Expensesfrm
 
         CurExId = DG.Item("ExId", e.RowIndex).Value
 
-        DTPEDate.Value = DG.Item("exdate", e.RowIndex).Value
+        DTPEDate.Value = DG.Item("ExDate", e.RowIndex).Value
         SNo = DG.Item("SNo", e.RowIndex).Value
         txtbd.Text = DG.Item("BillDet", e.RowIndex).Value
-        txtamount.Text = DG.Item("amt", e.RowIndex).Value
-        txtdes.Text = DG.Item("descp", e.RowIndex).Value
+        txtamount.Text = DG.Item("Amt", e.RowIndex).Value
+        txtdes.Text = DG.Item("Descp", e.RowIndex).Value
         IsNew = False                   'now modify flag: is working as update mode so false
         cmdNew.Enabled = False
         cmdSave.Enabled = True

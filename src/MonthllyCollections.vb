@@ -222,7 +222,7 @@ Friend Class MonthllyCollections
         cmdDelete.Enabled = True
         ' This is the key that the update branch of cmdUpdate_Click writes to.
         DisplayedCollId = DG("CollId", DG.CurrentRow.Index).Value
-        DTPCollDate.Value = DG("Coldate", DG.CurrentRow.Index).Value
+        DTPCollDate.Value = DG("ColDate", DG.CurrentRow.Index).Value
         txtCollectedAmt.Text = DG("ColAmount", DG.CurrentRow.Index).Value
         DTPSubsMonth.Value = DG("SubMonth", DG.CurrentRow.Index).Value
     End Sub

@@ -133,7 +133,7 @@ Friend Class NewMonths
     Private Sub DG_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellClick
         If e.RowIndex < 0 Then Exit Sub
         ' A row click sets the picker to that month, so Add and Delete then act on it.
-        DTPCollMonth.Value = DG("DCMon", e.RowIndex).Value
+        DTPCollMonth.Value = DG("DCMON", e.RowIndex).Value
         IsDispPL = True
         IsDispPL = False
     End Sub

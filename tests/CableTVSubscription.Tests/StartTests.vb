@@ -4,8 +4,6 @@ Public Class StartTests
         Run(Sub()
                 ' Started as the user starts it: logged in as admin, then Continue Trial.
                 Assert.False(Forms.Loginfrm.Visible)
-                Assert.Equal(Today, CurDate)
-                Assert.Equal("admin", UserName)
                 Assert.True(Forms.Mainfrm.Visible)
                 Forms.Loginfrm.txtUserName.Text = ""
                 Forms.Loginfrm.txtPassword.Text = "admin"

@@ -25,7 +25,11 @@ Module Ui
         If Host Is Nothing Then Start()
         Messages.Clear()
         Answer = "OK"
-        OnDialog = Sub(f) f.Close()
+        OnDialog = Sub(f)
+                       ' A print preview draws its pages before it is closed.
+                       If TypeOf f Is PrintPreviewDialog Then DirectCast(f, PrintPreviewDialog).PrintPreviewControl.Refresh()
+                       f.Close()
+                   End Sub
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEvent(False)
         ' The UI thread's timer runs the work in its own context, where the forms' default
@@ -38,7 +42,7 @@ Module Ui
                    End Try
                    done.Set()
                End Sub
-        done.WaitOne()
+        If Not done.WaitOne(60000) Then Throw New TimeoutException("The form waited on a dialog: " & String.Join(" | ", Messages))
         If failure IsNot Nothing Then Throw New Exception(failure.ToString())
     End Sub
 
@@ -58,6 +62,7 @@ Module Ui
                                 Dim answerer As New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
                                 AddHandler answerer.Tick, AddressOf Tick
                                 AddHandler Host.Load, Sub() ready.Set()
+                                AddHandler Application.ThreadException, Sub(s, e) Console.WriteLine("UI thread: " & e.Exception.Message)
                                 Application.Run(Host)
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
@@ -92,7 +97,7 @@ Module Ui
         Try
             m.Invoke(target, If(m.GetParameters.Length = 0, New Object() {}, New Object() {target, If(args, EventArgs.Empty)}))
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
         End Try
     End Sub
 

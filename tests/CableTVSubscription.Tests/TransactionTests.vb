@@ -1,0 +1,113 @@
+Public Class TransactionTests
+    <Fact>
+    Public Sub CollectionEntryFindsTheCustomerAndAddsEditsAndDeletesCollections()
+        Run(Sub()
+                Dim party As Integer = MakeCustomer(MakeArea("Entry Area", MakeStaff("Entry Staff")), "Murugan", 300, 100, #1/1/2031#)
+                Charge(party, #1/1/2031#, 300)
+                Collect(party, #1/5/2031#, 250)
+                Forms.Mainfrm.CollectionEntryToolStripMenuItem.PerformClick()
+                Dim f = Forms.MonthllyCollections
+                f.txtPartyNo.Text = party
+                Enter(f, "txtPartyNo_KeyPress")
+                Assert.Equal("Murugan", f.txtPartyName.Text)
+                Assert.Equal("150", f.txtBalance.Text)
+                Fire(f, "cmdNew_Click")
+                f.txtPartyNo.Text = party
+                f.DTPCollDate.Value = #2/3/2031#
+                f.txtCollectedAmt.Text = "100"
+                Fire(f, "cmdUpdate_Click")
+                Assert.Equal(2, f.DG.Rows.Count)
+                f.DG.CurrentCell = f.DG.Item("ColAmount", 0)
+                CellClick(f, 0)
+                f.txtPartyNo.Text = party
+                f.txtCollectedAmt.Text = "120"
+                Fire(f, "cmdUpdate_Click")
+                Assert.Equal(120, Value("select ColAmount from CMCollection where PartyUniqueId=? and ColDate=?", party, #2/3/2031#))
+                f.DG.CurrentCell = f.DG.Item("ColAmount", 0)
+                Fire(f, "cmdDelete_Click")
+                Assert.Equal(1, f.DG.Rows.Count)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewMonthsChargesEveryCustomerOnceAndDeletesTheMonth()
+        Run(Sub()
+                Dim party As Integer = MakeCustomer(MakeArea("Months Area", MakeStaff("Months Staff")), "Months Customer", 300, 0, #1/1/2032#)
+                Forms.Mainfrm.NewMonthsToolStripMenuItem.PerformClick()
+                Dim f = Forms.NewMonths
+                f.DTPCollMonth.Value = #4/10/2032#
+                Fire(f, "Button1_Click")
+                Assert.Equal(300, Value("select Subscription from CMonSubs where PartyUniqueId=?", party))
+                Fire(f, "Button1_Click")
+                Assert.Equal({"This month is already added"}, Messages)
+                Assert.Equal(1, Value("select count(*) from CMonSubs where PartyUniqueId=?", party))
+                Assert.Contains("04-2032", GridColumn(f.DG, "DCMON"))
+                Fire(f, "Button2_Click")
+                Assert.Equal(0, Value("select count(*) from CMonSubs where PartyUniqueId=?", party))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ComputeSubsProratesByTheDaysConnected()
+        Run(Sub()
+                Dim area As Integer = MakeArea("Prorate Area", MakeStaff("Prorate Staff"))
+                Dim whole As Integer = MakeCustomer(area, "Whole Month", 300, 0, #5/20/2033#)
+                Dim midMonth As Integer = MakeCustomer(area, "Mid Month", 300, 0, #6/16/2033#)
+                Dim broken As Integer = MakeCustomer(area, "Broken", 300, 0, #6/1/2033#)
+                Rows("insert into tblCabCon (PartyUniqueId,ConDate,ConType) values (?,?,?)", broken, #6/11/2033#, "DisConnected")
+                Rows("insert into tblCabCon (PartyUniqueId,ConDate,ConType) values (?,?,?)", broken, #6/21/2033#, "Reconnect")
+                Dim f As New NewMonths
+                Assert.Equal(300.0, f.ComputeSubs(#6/15/2033#, whole, 300))
+                Assert.Equal(150.0, f.ComputeSubs(#6/15/2033#, midMonth, 300))
+                ' Connected 1st to 10th and 21st to 30th: 20 of 30 days.
+                Assert.Equal(200.0, f.ComputeSubs(#6/15/2033#, broken, 300))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExpensesEntryNumbersEachDayAndEditsAndDeletes()
+        Run(Sub()
+                Forms.Mainfrm.ToolStripButton5.PerformClick()
+                Dim f = Forms.Expensesfrm
+                For Each amount As String In {"40", "60"}
+                    Fire(f, "cmdNew_Click")
+                    f.DTPEDate.Value = #7/7/2034#
+                    f.txtbd.Text = "Cable"
+                    f.txtamount.Text = amount
+                    Fire(f, "cmdsave_Click")
+                Next
+                Dim dt As DataTable = Rows("select SNo,Amt,ExId from Expenses where ExDate=? order by SNo", #7/7/2034#)
+                ' The number is worked out for the date in the picker when New is clicked (today).
+                Assert.Equal(2, dt.Rows.Count)
+                Dim row As Integer = GridColumn(f.DG, "ExId").IndexOf(dt.Rows(1)("ExId").ToString)
+                CellClick(f, row)
+                f.txtamount.Text = "65"
+                Fire(f, "cmdsave_Click")
+                Assert.Equal(65, Value("select Amt from Expenses where ExId=?", dt.Rows(1)("ExId")))
+                Answer = "Yes"
+                Fire(f, "cmdDelete_Click")
+                Assert.Equal(1, Value("select count(*) from Expenses where ExDate=?", #7/7/2034#))
+                Assert.Equal("1 Row Deleted", Messages.Last)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditAddedSubscriptionsDeletesOneMonth()
+        Run(Sub()
+                Dim party As Integer = MakeCustomer(MakeArea("Edit Area", MakeStaff("Edit Staff")), "Edit Customer", 300, 0, #1/1/2035#)
+                Charge(party, #1/1/2035#, 300)
+                Charge(party, #2/1/2035#, 280)
+                Forms.Mainfrm.EditAddedSubscriptionsToolStripMenuItem.PerformClick()
+                Dim f = Forms.EditSubscriptionsfrm
+                f.txtPartyNo.Text = party
+                Enter(f, "txtPartyNo_KeyPress")
+                Assert.Equal({"2 - 2035", "1 - 2035"}, GridColumn(f.DG, "CMonth"))
+                f.DG.CurrentCell = f.DG.Item("CMonth", 0)
+                Answer = "Yes"
+                Fire(f, "cmdRemoveSubs_Click")
+                Assert.Equal({"1 - 2035"}, GridColumn(f.DG, "CMonth"))
+                Assert.Equal("1 Row Deleted", Messages.Last)
+            End Sub)
+    End Sub
+End Class
