@@ -31,10 +31,9 @@ Public Class AreawiseCollection
         strqrystring = "Insert into CLP select b.AreaCode,b.AreaName," & _
         "b.AreaCode as AreaNo,a.PartyUniqueId as PUId,a.PartyId as Pid,a.PartyName,"
 
-        ' In SQL, SUM over no rows is Null and any sum with Null is Null. A party with no
-        ' subscriptions or no collections gets a Null Balance and then fails every Balance filter
-        ' below. For example, 100 + 300 - 250 gives 150.
-        strqrystring = strqrystring & " (a.OpeningBalance)+(select sum(Subscription) from CMonSubs where PartyUniqueid=a.partyUniqueId)-(select sum(ColAmount) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
+        ' Balance is the opening balance plus all subscriptions minus all collections, for example
+        ' 100 + 300 - 250 gives 150.
+        strqrystring = strqrystring & " (a.OpeningBalance)+(select IIf(Count(*)=0,0,Sum(Subscription)) from CMonSubs where PartyUniqueid=a.partyUniqueId)-(select IIf(Count(*)=0,0,Sum(ColAmount)) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
 
         strqrystring = strqrystring & " from PartyDetails a,AreaDetails b where b.AreaCode=a.AreaNo and " & _
         " b.AreaCode=? Order by a.PartyId;"

@@ -13,20 +13,20 @@ CREATE TABLE Staff_Details (Staff_Id Integer PRIMARY KEY, Staff_Name Text, Sex T
 -- AreaNo is the area's number under the name that the delete and the customers use.
 CREATE TABLE AreaDetails (AreaCode Integer PRIMARY KEY, AreaName Text, Staff_Id Number, AreaNo Integer AS (AreaCode));
 CREATE TABLE PartyDetails (PartyUniqueId Integer PRIMARY KEY, PartyId Number, AreaNo Number, PartyName Text,
-  MonthlyCharges Number, DepositCollected Number, OpeningBalance Number DEFAULT 0);
+  MonthlyCharges Double, DepositCollected Double, OpeningBalance Double DEFAULT 0);
 CREATE TABLE tblCabCon (ConnectionId Integer PRIMARY KEY AUTOINCREMENT, PartyUniqueId Number, ConDate DateTime, ConType Text);
-CREATE TABLE CMonSubs (PartyUniqueId Number, ColMonth DateTime, Subscription Number);
+CREATE TABLE CMonSubs (PartyUniqueId Number, ColMonth DateTime, Subscription Double);
 CREATE TABLE CMCollection (CollId Integer PRIMARY KEY AUTOINCREMENT, PartyUniqueId Number, ColType Text,
-  ColDate DateTime, ColAmount Number, SubsMonth Text);
+  ColDate DateTime, ColAmount Double, SubsMonth Text);
 CREATE TABLE ExpType (TypeOfExp Text);
-CREATE TABLE Expenses (ExId Integer PRIMARY KEY AUTOINCREMENT, ExDate DateTime, SNo Number, BillDet Text, Amt Number, Descp Text);
+CREATE TABLE Expenses (ExId Integer PRIMARY KEY AUTOINCREMENT, ExDate DateTime, SNo Number, BillDet Text, Amt Double, Descp Text);
 
 -- Work tables of the reports, which drop and create them again on every run.
 CREATE TABLE CLP (AreaCode Number);
 CREATE TABLE TBLREP (Coumlid Number);
 CREATE TABLE OPTBLREP (Coumlid Number);
 CREATE TABLE CTmpBal (PartyUniqueId Number, PartyId Number, AreaNo Number, AreaName Text, PartyName Text,
-  OpBalance Number, AddSubs Number);
+  OpBalance Double, AddSubs Double);
 
 -- Saved queries, run by name.
 CREATE TABLE MSysQueries (Name Text PRIMARY KEY, SQL Text);

@@ -163,7 +163,7 @@ Public Class CollectionAgents
             If cn.State = ConnectionState.Open Then cn.Close()
             cn.ConnectionString = constr
             cn.Open()
-            cmd = New OleDbCommand("select count(*) from staff_Details where Staff_Id=?", cn)
+            cmd = New OleDbCommand("select count(*) from AreaDetails where Staff_Id=?", cn)
             cmd.Parameters.AddWithValue("Staff_Id", Val(txtStaffId.Text))
             If cmd.ExecuteScalar > 0 Then
                 msg = txtStaff_Name.Text & " have Collection Areas unable to delete"

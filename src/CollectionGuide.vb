@@ -25,9 +25,8 @@ Public Class CollectionGuide
         cmd.ExecuteNonQuery()
         strsql = "Insert into CLP select b.AreaCode,b.AreaName,b.AreaCode as AreaNo,a.PartyUniqueId as PUId,a.PartyId as Pid,a.PartyName,"
         ' Balance is opening balance plus all subscriptions minus all collections, e.g. 500 + 1200
-        ' - 900 = 800. A party with no subscription rows or no collection rows gets a Null sum, so
-        ' its Balance is Null and it never passes the Balance filters below.
-        strsql += " (a.OpeningBalance)+(select sum(Subscription) from CMonSubs where PartyUniqueid=a.partyUniqueId)-(select sum(ColAmount) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
+        ' - 900 = 800.
+        strsql += " (a.OpeningBalance)+(select IIf(Count(*)=0,0,Sum(Subscription)) from CMonSubs where PartyUniqueid=a.partyUniqueId)-(select IIf(Count(*)=0,0,Sum(ColAmount)) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
         strsql = strsql & " from PartyDetails a,AreaDetails b where b.AreaCode=a.AreaNo and  b.Staff_Id=" & cmbagent.SelectedValue & " Order by a.PartyId;"
         cmd = New OleDbCommand(strsql, cn)
         cmd.ExecuteNonQuery()

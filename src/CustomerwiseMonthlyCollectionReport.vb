@@ -18,7 +18,8 @@ Public Class CustomerwiseMonthlyCollectionReport
         If cn.State = ConnectionState.Open Then cn.Close()
         cn.ConnectionString = constr
         cn.Open()
-        cmd = New OleDbCommand("SELECT a.[PartyUniqueId] as UID, [PartyId], [PartyName] from PartyDetails a, CMCollection b where Month(ColDate) = " & Month(DTPFrom.Value) & " and a.PartyUniqueId=b.PartyUniqueId and areano=? order by PartyId,a.PartyUniqueId", cn)
+        cmd = New OleDbCommand("SELECT a.[PartyUniqueId] as UID, [PartyId], [PartyName] from PartyDetails a, CMCollection b where Month(ColDate) = " & Month(DTPFrom.Value) & " and Year(ColDate)=? and a.PartyUniqueId=b.PartyUniqueId and areano=? order by PartyId,a.PartyUniqueId", cn)
+        cmd.Parameters.AddWithValue("@year", Year(DTPFrom.Value))
         cmd.Parameters.AddWithValue("@areano", cmbArea.SelectedValue)
         Dim rdr As OleDbDataReader = cmd.ExecuteReader()
         Dim dt As New DataTable

@@ -14,11 +14,9 @@ Public Class EditSubscriptionsfrm
             If Val(txtPartyNo.Text) > 0 Then
                 Dim CustInfoQuery, CustInfoQuery1 As String
                 ' Balance is OpeningBalance plus all billed subscriptions minus all collections.
-                ' If the customer has no CMonSubs or no CMCollection rows, that SUM is NULL, so
-                ' Balance is NULL and shows as an empty box.
                 CustInfoQuery = "select a.PartyUniqueId,a.AreaNo,a.PartyId,a.PartyName,a.OpeningBalance+" & _
-                                "(select sum(Subscription) from CMonSubs "
-                CustInfoQuery1 = " where PartyUniqueid=a.partyUniqueId)-(select sum(ColAmount) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
+                                "(select IIf(Count(*)=0,0,Sum(Subscription)) from CMonSubs "
+                CustInfoQuery1 = " where PartyUniqueid=a.partyUniqueId)-(select IIf(Count(*)=0,0,Sum(ColAmount)) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
                 CustInfoQuery = CustInfoQuery & CustInfoQuery1 & " from PartyDetails a where a.PartyUniqueId=?"
 
                 cn = New OleDbConnection()

@@ -107,7 +107,8 @@ Friend Class ExpensesTypeMaster
 		lstExp.ValueMember = "TypeofExp"
 		lstExp.DisplayMember = "TypeofExp"
 		' Comes after binding, which can select a row and raise SelectedIndexChanged, enabling
-		' Cancel.
+		' Cancel and setting the button to Update.
+		cmdAddE.Text = "Add to List"
 		cmdCancelExp.Enabled = False
 		
 	End Sub

@@ -92,7 +92,7 @@ Friend Class Expensesfrm
             ' OleDb parameters bind by position, not by name, so this order must match the
             ' placeholders in the INSERT text.
             With cmd.Parameters
-                .AddWithValue("ExDate", DTPEDate.Value)
+                .AddWithValue("ExDate", DTPEDate.Value.Date)
                 .AddWithValue("SNo", SNo)
                 .AddWithValue("BillDet", txtbd.Text)
                 .AddWithValue("Amt", txtamount.Text)
@@ -103,7 +103,7 @@ Friend Class Expensesfrm
             ' Bound by position: ExId must stay last because its placeholder comes last, after the
             ' SET list.
             With cmd.Parameters
-                .AddWithValue("ExDate", DTPEDate.Value)
+                .AddWithValue("ExDate", DTPEDate.Value.Date)
                 .AddWithValue("SNo", SNo)
                 .AddWithValue("BillDet", txtbd.Text)
                 .AddWithValue("Amt", txtamount.Text)

@@ -156,10 +156,9 @@ Friend Class MonthllyCollections
                 Dim dtrCustomer As OleDb.OleDbDataReader
                 Dim Sql As String = String.Empty
                 ' Balance is the opening balance plus all subscriptions minus all collections,
-                ' e.g. 100 + 300 - 250 = 150. If either subquery finds no rows, its Sum is Null
-                ' and the whole Balance is Null.
-                Sql = "select a.PartyUniqueId,a.AreaNo,a.PartyId,a.PartyName,a.OpeningBalance+(select sum(Subscription) "
-                Sql &= " from CMonSubs where PartyUniqueid=a.partyUniqueId)-(select sum(ColAmount) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
+                ' e.g. 100 + 300 - 250 = 150.
+                Sql = "select a.PartyUniqueId,a.AreaNo,a.PartyId,a.PartyName,a.OpeningBalance+(select IIf(Count(*)=0,0,Sum(Subscription)) "
+                Sql &= " from CMonSubs where PartyUniqueid=a.partyUniqueId)-(select IIf(Count(*)=0,0,Sum(ColAmount)) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
                 Sql &= " from PartyDetails a where a.PartyUniqueId=@PartyUniqueId"
                 ReOpenCon(cn)
                 cmd = New System.Data.OleDb.OleDbCommand(Sql, cn)

@@ -1,6 +1,6 @@
 Public Class MasterTests
     <Fact>
-    Public Sub CollectionInchargesAddEditAndDeleteAsItsSqlDecides()
+    Public Sub CollectionInchargesAddEditAndDeleteOnlyWithoutAreas()
         Run(Sub()
                 Forms.Mainfrm.CollectionInchargesToolStripMenuItem.PerformClick()
                 Dim f = Forms.CollectionAgents
@@ -14,9 +14,13 @@ Public Class MasterTests
                 Fire(f, "cmdSave_Click")
                 Assert.Contains("Ravi Kumar", GridColumn(f.DG, "Staff_Name"))
                 Assert.DoesNotContain("Ravi Incharge", GridColumn(f.DG, "Staff_Name"))
-                ' The delete's given SQL counts the incharge itself, so it always keeps the row.
+                Dim area As Integer = MakeArea("Ravi Area", f.txtStaffId.Text)
                 Fire(f, "cmdDelete_Click")
-                Assert.Equal({"New Staff Details Added", "Current Staff Details updated", "Do you want to delete Ravi Kumar", "Ravi Kumar have Collection Areas unable to delete"}, Messages)
+                Assert.Contains("Ravi Kumar", GridColumn(f.DG, "Staff_Name"))
+                Rows("delete from AreaDetails where AreaCode=?", area)
+                Fire(f, "cmdDelete_Click")
+                Assert.DoesNotContain("Ravi Kumar", GridColumn(f.DG, "Staff_Name"))
+                Assert.Equal({"New Staff Details Added", "Current Staff Details updated", "Do you want to delete Ravi Kumar", "Ravi Kumar have Collection Areas unable to delete", "Do you want to delete Ravi Kumar"}, Messages)
             End Sub)
     End Sub
 
@@ -55,15 +59,18 @@ Public Class MasterTests
         Run(Sub()
                 Forms.Mainfrm.ExpensesMasterToolStripMenuItem.PerformClick()
                 Dim f = Forms.ExpensesTypeMaster
-                f.txtExp.Text = "Cable Repair"
+                For Each name As String In {"Cable Repair", "Salary"}
+                    f.txtExp.Text = name
+                    Fire(f, "cmdAddE_Click")
+                Next
+                Assert.NotEqual(-1, f.lstExp.FindStringExact("Cable Repair"))
+                f.lstExp.SelectedIndex = f.lstExp.FindStringExact("Salary")
+                f.txtExp.Text = "Staff Salary"
                 Fire(f, "cmdAddE_Click")
-                f.lstExp.SelectedIndex = f.lstExp.FindStringExact("Cable Repair")
-                f.txtExp.Text = "Amplifier Repair"
-                Fire(f, "cmdAddE_Click")
-                Assert.Equal(-1, f.lstExp.FindStringExact("Cable Repair"))
-                f.lstExp.SelectedIndex = f.lstExp.FindStringExact("Amplifier Repair")
+                Assert.Equal(-1, f.lstExp.FindStringExact("Salary"))
+                f.lstExp.SelectedIndex = f.lstExp.FindStringExact("Staff Salary")
                 Fire(f, "cmddelexp_Click")
-                Assert.Equal(-1, f.lstExp.FindStringExact("Amplifier Repair"))
+                Assert.Equal(-1, f.lstExp.FindStringExact("Staff Salary"))
             End Sub)
     End Sub
 
@@ -126,8 +133,8 @@ Public Class MasterTests
                 Forms.MonthllyCollections.txtPartyNo.Text = party
                 Enter(Forms.MonthllyCollections, "txtPartyNo_KeyPress")
                 Assert.Equal("Lakshmi", Forms.MonthllyCollections.txtPartyName.Text)
-                ' Opening balance with no charges and no collections: the given SQL's sum is Null.
-                Assert.Equal("", Forms.MonthllyCollections.txtBalance.Text)
+                ' Opening balance with no charges and no collections.
+                Assert.Equal("50", Forms.MonthllyCollections.txtBalance.Text)
                 Forms.MonthllyCollections.Close()
             End Sub)
     End Sub

@@ -8,7 +8,8 @@ Public Class ReportTests
         Dim balances() As Integer = {150, 400, 90}
         For i As Integer = 0 To 2
             Charge(parties(i), New Date(year, 1, 1), 300)
-            Collect(parties(i), New Date(year, 1, 10 + i), If(i = 1, 100, 0) + 300 - balances(i))
+            ' Two has paid nothing yet: its balance is its opening 100 and the charge.
+            If i <> 1 Then Collect(parties(i), New Date(year, 1, 10 + i), 300 - balances(i))
         Next
         Return staff
     End Function
@@ -48,10 +49,10 @@ Public Class ReportTests
                 Forms.Mainfrm.mnuAreawiseCollectionReport.PerformClick()
                 Dim f = Forms.AreawiseCollection
                 CellClick(f, GridColumn(f.DG, "AreaName").IndexOf("Areawise North"))
-                f.txtfrom.Text = "0"
-                f.txtto.Text = "200"
+                f.txtfrom.Text = "200"
+                f.txtto.Text = "500"
                 Fire(f, "btnPreview_Click")
-                Assert.Equal({f.txtAreaId.Text & "-Areawise North:", "Areawise One:150"}, ReportRows(f))
+                Assert.Equal({f.txtAreaId.Text & "-Areawise North:", "Areawise Two:400"}, ReportRows(f))
                 Assert.Equal(2, Field(f, "RowIndex"))
                 Fire(f, "btnPrint_Click")
             End Sub)
@@ -108,8 +109,10 @@ Public Class ReportTests
                 Dim area As Integer = MakeArea("Monthly Area", MakeStaff("Monthly Staff"))
                 Dim paid As Integer = MakeCustomer(area, "Paid In May", 300, 0, #1/1/2040#)
                 Dim other As Integer = MakeCustomer(area, "Paid In June", 300, 0, #1/1/2040#)
+                Dim yearBefore As Integer = MakeCustomer(area, "Paid In May A Year Before", 300, 0, #1/1/2039#)
                 Collect(paid, #5/4/2040#, 300)
                 Collect(other, #6/4/2040#, 300)
+                Collect(yearBefore, #5/4/2039#, 300)
                 Forms.Mainfrm.CustomerWiseMonthWiseCollectionReportToolStripMenuItem.PerformClick()
                 Dim f = Forms.CustomerwiseMonthlyCollectionReport
                 f.DTPFrom.Value = #5/1/2040#
@@ -143,16 +146,20 @@ Public Class ReportTests
                 Dim staff As Integer = MakeStaff("Detail Staff")
                 Dim ticked As Integer = MakeCustomer(MakeArea("Detail Ticked", staff), "Ticked Customer", 300, 0, #1/1/2042#)
                 Dim unticked As Integer = MakeCustomer(MakeArea("Detail Unticked", staff), "Unticked Customer", 300, 0, #1/1/2042#)
+                Dim half As Integer = MakeCustomer(MakeArea("Detail Half", staff), "Half Customer", 300, 0, #1/1/2042#)
                 Collect(ticked, #3/3/2042#, 70)
                 Collect(unticked, #3/3/2042#, 90)
+                Collect(half, #3/4/2042#, 349.5)
                 Forms.Mainfrm.DetailedCollectionReportToolStripMenuItem.PerformClick()
                 Dim f = Forms.PartyDetailedCollectionReport
                 f.DGArea.Rows(GridColumn(f.DGArea, "AreaName").IndexOf("Detail Ticked")).Cells(1).Value = True
+                f.DGArea.Rows(GridColumn(f.DGArea, "AreaName").IndexOf("Detail Half")).Cells(1).Value = True
                 f.DTPFrom.Value = #3/1/2042#
                 f.DTPTo.Value = #3/31/2042#
                 Fire(f, "cmdShow_Click")
-                Assert.Equal({"Ticked Customer"}, GridColumn(f.DG, "PartyName"))
-                Assert.Equal({"Mar-2042"}, GridColumn(f.DG, "SubMonth"))
+                Assert.Equal({"Ticked Customer", "Half Customer"}, GridColumn(f.DG, "PartyName"))
+                Assert.Equal({"70", "349.5"}, GridColumn(f.DG, "ColAmount"))
+                Assert.Equal({"Mar-2042", "Mar-2042"}, GridColumn(f.DG, "SubMonth"))
             End Sub)
     End Sub
 

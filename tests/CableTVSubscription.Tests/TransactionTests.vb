@@ -68,18 +68,20 @@ Public Class TransactionTests
     <Fact>
     Public Sub ExpensesEntryNumbersEachDayAndEditsAndDeletes()
         Run(Sub()
+                ' New Months sets the date that New puts in the picker to Now, time of day and all.
+                Forms.Mainfrm.NewMonthsToolStripMenuItem.PerformClick()
+                Forms.NewMonths.Close()
                 Forms.Mainfrm.ToolStripButton5.PerformClick()
                 Dim f = Forms.Expensesfrm
                 For Each amount As String In {"40", "60"}
                     Fire(f, "cmdNew_Click")
-                    f.DTPEDate.Value = #7/7/2034#
                     f.txtbd.Text = "Cable"
                     f.txtamount.Text = amount
                     Fire(f, "cmdsave_Click")
                 Next
-                Dim dt As DataTable = Rows("select SNo,Amt,ExId from Expenses where ExDate=? order by SNo", #7/7/2034#)
-                ' The number is worked out for the date in the picker when New is clicked (today).
+                Dim dt As DataTable = Rows("select SNo,Amt,ExId from Expenses where ExDate=? order by SNo", Today)
                 Assert.Equal(2, dt.Rows.Count)
+                Assert.Equal(2, dt.Rows(1)("SNo"))
                 Dim row As Integer = GridColumn(f.DG, "ExId").IndexOf(dt.Rows(1)("ExId").ToString)
                 CellClick(f, row)
                 f.txtamount.Text = "65"
@@ -87,7 +89,7 @@ Public Class TransactionTests
                 Assert.Equal(65, Value("select Amt from Expenses where ExId=?", dt.Rows(1)("ExId")))
                 Answer = "Yes"
                 Fire(f, "cmdDelete_Click")
-                Assert.Equal(1, Value("select count(*) from Expenses where ExDate=?", #7/7/2034#))
+                Assert.Equal(1, Value("select count(*) from Expenses where ExDate=?", Today))
                 Assert.Equal("1 Row Deleted", Messages.Last)
             End Sub)
     End Sub
@@ -102,6 +104,7 @@ Public Class TransactionTests
                 Dim f = Forms.EditSubscriptionsfrm
                 f.txtPartyNo.Text = party
                 Enter(f, "txtPartyNo_KeyPress")
+                Assert.Equal("580", f.txtBalance.Text)
                 Assert.Equal({"2 - 2035", "1 - 2035"}, GridColumn(f.DG, "CMonth"))
                 f.DG.CurrentCell = f.DG.Item("CMonth", 0)
                 Answer = "Yes"
