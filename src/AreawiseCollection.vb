@@ -93,6 +93,7 @@ Public Class AreawiseCollection
                 cmdins.Parameters.AddWithValue("@PartyName", dtr.Item("PartyName").ToString())
                 cmdins.ExecuteNonQuery()
             End While
+            dtr.Close()
 
         Next
 
@@ -101,8 +102,8 @@ Public Class AreawiseCollection
         dtrSip = cmd.ExecuteReader
         dtRepMain = New DataTable
         dtRepMain.Load(dtrSip)
-        ' These resets must come before any print run, because PrintPageHandler only ever advances
-        ' them.
+        ' PrintPageHandler advances these and resets them after the last page, so a print from the
+        ' preview starts again from the first row.
         PN = 1
         RowIndex = 0
 
@@ -120,7 +121,7 @@ Public Class AreawiseCollection
     Private RowIndex As Integer
     ''' <summary>
     ''' PN and RowIndex are fields, not locals, because each PrintPage call continues where the
-    ''' previous page stopped. Only PrepareList resets them.
+    ''' previous page stopped. PrepareList and the last page reset them.
     ''' </summary>
     Private Sub PrintPageHandler(ByVal sender As Object, _
       ByVal args As PrintPageEventArgs)
@@ -237,10 +238,10 @@ Public Class AreawiseCollection
                         Dim mp As String
                         mp = dtRepMain.Rows(RowIndex).Item("Balance")
                         Dim v As String
-                        ' RSet pads on the left to four characters and keeps only the first four
-                        ' when the text is longer. For example, "250" becomes " 250" and "12345"
-                        ' becomes "1234". Courier New keeps the digits aligned.
-                        v = RSet(mp, 4)
+                        ' PadLeft pads on the left to four characters and keeps a longer text whole.
+                        ' For example, "250" becomes " 250" and "12345" stays "12345". Courier New
+                        ' keeps the digits aligned.
+                        v = mp.PadLeft(4)
                         args.Graphics.DrawString(v, _
                         New Font("Courier New", 10, FontStyle.Bold), _
                         Brushes.Black, 285, 100 + (i * 20))
@@ -275,7 +276,7 @@ Public Class AreawiseCollection
                         Dim mp As String
                         mp = dtRepMain.Rows(RowIndex).Item("Balance")
                         Dim v As String
-                        v = RSet(mp, 4)
+                        v = mp.PadLeft(4)
                         args.Graphics.DrawString(v, _
                        New Font("Courier New", 10, FontStyle.Bold), _
                         Brushes.Black, 630, 100 + ((i - 47) * 20))
@@ -295,6 +296,7 @@ Public Class AreawiseCollection
             Exit Sub
         Else
             args.HasMorePages = False
+            RowIndex = 0 : PN = 1
         End If
 
 

@@ -18,7 +18,7 @@ CREATE TABLE tblCabCon (ConnectionId Integer PRIMARY KEY AUTOINCREMENT, PartyUni
 CREATE TABLE CMonSubs (PartyUniqueId Number, ColMonth DateTime, Subscription Double);
 CREATE TABLE CMCollection (CollId Integer PRIMARY KEY AUTOINCREMENT, PartyUniqueId Number, ColType Text,
   ColDate DateTime, ColAmount Double, SubsMonth Text);
-CREATE TABLE ExpType (TypeOfExp Text);
+CREATE TABLE ExpType (TypeOfExp Text PRIMARY KEY);
 CREATE TABLE Expenses (ExId Integer PRIMARY KEY AUTOINCREMENT, ExDate DateTime, SNo Number, BillDet Text, Amt Double, Descp Text);
 
 -- Work tables of the reports, which drop and create them again on every run.

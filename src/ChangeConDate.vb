@@ -21,9 +21,8 @@ Public Class ChangeConDate
     End Sub
 
 
-    Private Sub ChangeConDate_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Runs on every activation, so returning to this window resets the picked date to
-        ' PassedDate.
+    Private Sub ChangeConDate_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Runs each time the dialog is shown, so returning to this window keeps the picked date.
         DTPCON.Value = PassedDate
     End Sub
 

@@ -46,6 +46,7 @@ Public Class CollectionAgents
         ' keep one of the pair selected.
         RBYes.Checked = sd.Item("IsActive")
         If RBYes.Checked = False Then RBNo.Checked = True
+        sd.Close()
 
     End Sub
     ''' <summary>

@@ -160,10 +160,10 @@ Public Class CollectionGuide
                         Dim str As String
                         Dim rstr As String
                         str = CStr(dtRepMain.Rows(RowIndex).Item("Balance"))
-                        ' RSet pads the balance on the left to four characters. With fixed-width
-                        ' Courier New this lines the values up on the right, e.g. "800" becomes "
-                        ' 800".
-                        rstr = RSet(str, 4)
+                        ' PadLeft pads the balance on the left to four characters and keeps a longer
+                        ' one whole. With fixed-width Courier New this lines the values up on the
+                        ' right, e.g. "800" becomes " 800".
+                        rstr = str.PadLeft(4)
                         args.Graphics.DrawString(rstr, New Font("Courier New", 10, FontStyle.Bold), Brushes.Black, 285, 100 + (x) * 20)
                     End If
                     RowIndex += 1
@@ -187,7 +187,7 @@ Public Class CollectionGuide
                         Dim str As String
                         Dim rstr As String
                         str = CStr(dtRepMain.Rows(RowIndex).Item("Balance"))
-                        rstr = RSet(str, 4)
+                        rstr = str.PadLeft(4)
                         args.Graphics.DrawString(rstr, New Font("Courier New", 10, FontStyle.Bold), Brushes.Black, 630, 100 + (x - 47) * 20)
 
                     End If
@@ -198,11 +198,13 @@ Public Class CollectionGuide
             End While
         End If
         ' PN advances only when another page follows, so each page header shows its own number.
+        ' After the last page both start again, so a print from the preview has every row.
         If RowIndex < dtRepMain.Rows.Count Then
             args.HasMorePages = True
             PN += 1
         Else
             args.HasMorePages = False
+            RowIndex = 0 : PN = 1
         End If
     End Sub
     Private Sub frmAgentwiseCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -54,6 +54,7 @@ Public Class CustomerAreaTransferfrm
         If Not IsDBNull(dr("PartyName")) Then txtPartyName.Text = dr("PartyName")
         If Not IsDBNull(dr("MonthlyCharges")) Then txtMonthlyCharges.Text = dr("MonthlyCharges")
         If Not IsDBNull(dr("DepositCollected")) Then txtDepositCollected.Text = dr("DepositCollected")
+        dr.Close()
 
         txtPartyName.Focus()
         txtPartyName.SelectAll()
@@ -101,11 +102,15 @@ Public Class CustomerAreaTransferfrm
             .Parameters.Clear()
             .Parameters.AddWithValue("@NewArea", cmbNewArea.SelectedValue)
             .Parameters.AddWithValue("@SourceArea", cmbSourceArea.SelectedValue)
-            ' txtPartyNo holds PartyUniqueId here. CDbl throws on empty text, which is the state
-            ' before a row is clicked and after a save.
-            .Parameters.AddWithValue("@PartyUniqueId", CDbl(txtPartyNo.Text))
-            .ExecuteNonQuery()
+            ' txtPartyNo holds PartyUniqueId here. It is empty before a row is clicked and after a
+            ' save; Val gives 0 then, which matches no customer.
+            .Parameters.AddWithValue("@PartyUniqueId", Val(txtPartyNo.Text))
+            Dim moved As Integer = .ExecuteNonQuery()
             .Parameters.Clear()
+            If moved = 0 Then
+                MsgBox("Select a customer of the source area", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
         End With
 
         MsgBox("Customer Transfer Complted", MsgBoxStyle.Information)

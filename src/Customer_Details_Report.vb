@@ -39,7 +39,7 @@ Public Class Customer_Details_Report
     End Sub
     ''' <summary>
     ''' Runs the saved query PreparePartyList and keeps the customers whose area and status are
-    ''' both ticked.
+    ''' both ticked. A customer with no connection yet has no status, and is not kept.
     ''' </summary>
     Private Sub cmdShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShow.Click
         ReOpenCon(cn)
@@ -47,7 +47,7 @@ Public Class Customer_Details_Report
         Dim dt As New DataTable
         dt.Load(cmd.ExecuteReader)
         For Each r As DataRow In dt.Select()
-            If Not (IsTicked(DGArea, chkArea, "AreaCode", r("AreaNo")) And IsTicked(DGStatus, chkStatus, "Status", r("ConType"))) Then r.Delete()
+            If Not (IsTicked(DGArea, chkArea, "AreaCode", r("AreaNo")) And IsTicked(DGStatus, chkStatus, "Status", "" & r("ConType"))) Then r.Delete()
         Next
         dt.AcceptChanges()
         DGCust.DataSource = dt

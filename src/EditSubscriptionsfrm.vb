@@ -19,9 +19,7 @@ Public Class EditSubscriptionsfrm
                 CustInfoQuery1 = " where PartyUniqueid=a.partyUniqueId)-(select IIf(Count(*)=0,0,Sum(ColAmount)) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
                 CustInfoQuery = CustInfoQuery & CustInfoQuery1 & " from PartyDetails a where a.PartyUniqueId=?"
 
-                cn = New OleDbConnection()
-                cn.ConnectionString = constr
-                cn.Open()
+                ReOpenCon(cn)
 
                 cmd = New OleDbCommand(CustInfoQuery, cn)
                 cmd.Parameters.AddWithValue("?", Val(txtPartyNo.Text))
@@ -90,8 +88,7 @@ Public Class EditSubscriptionsfrm
             If CDbl(choice) = MsgBoxResult.Yes Then
                 Dim iRow As Integer
 
-                cn = New OleDbConnection(constr)
-                cn.Open()
+                ReOpenCon(cn)
 
                 ' This removes every row for that customer and month, and the count is reported.
                 cmd = New OleDbCommand("delete from CMonSubs where PartyUniqueId=? and ColMonth=?", cn)

@@ -7,6 +7,9 @@ Friend Class ExpensesTypeMaster
 	Dim IsNew As Boolean
 	
 	Private Sub cmdAddE_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddE.Click
+		' A name that is already in ExpType fails the insert or update; the check at the end
+		' reports it.
+		On Error Resume Next
 		' The button caption doubles as the mode flag, so these strings must match those set in
 		' the other handlers.
 		If cmdAddE.Text = "Add to List" Then
@@ -44,7 +47,7 @@ Friend Class ExpensesTypeMaster
 			
 		End If
 		
-		If Err.Number = "-2147217873" Then
+		If Err.Number <> 0 Then
 			MsgBox("You have entered Duplicate", MsgBoxStyle.Critical)
 			cmdAddE.Text = "Add to List"
 			cmdCancelExp.Enabled = False

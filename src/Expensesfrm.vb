@@ -32,8 +32,7 @@ Friend Class Expensesfrm
             Dim Conf As String
             Conf = MsgBox("Sure to delete?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
             If Conf = MsgBoxResult.Yes Then
-                cn = New OleDbConnection(constr)
-                cn.Open()
+                ReOpenCon(cn)
                 cmd = New OleDbCommand("delete from Expenses where ExId=@ExId", cn)
                 cmd.Parameters.AddWithValue("ExId", CurExId)
                 ' ExecuteNonQuery returns the rows affected; it reports 0 when no row has that
@@ -86,6 +85,12 @@ Friend Class Expensesfrm
     ''' </summary>
     Private Sub cmdsave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSave.Click
         If IsNew Then
+            ' The serial number is counted again for the date picked now, which may differ from
+            ' the one that New counted for.
+            ReOpenCon(cn)
+            cmd = New OleDbCommand("select max(SNo) from Expenses where Exdate=@Exdate", cn)
+            cmd.Parameters.Add("Exdate", OleDbType.Date).Value = DTPEDate.Value.Date
+            SNo = Val("" & cmd.ExecuteScalar) + 1
             txtsno.Text = SNo
             IsNew = False
             cmd = New OleDbCommand("INSERT INTO Expenses (ExDate,SNo,BillDet,Amt,Descp)  values(@ExDate,@SNo,@BillDet,@Amt,@Descp)", cn)
@@ -111,9 +116,7 @@ Friend Class Expensesfrm
                 .AddWithValue("ExId", CurExId)
             End With
         End If
-        cn = New OleDbConnection
-        cn.ConnectionString = constr
-        cn.Open()
+        ReOpenCon(cn)
         cmd.ExecuteNonQuery()
         MsgBox("One Record Saved")
 

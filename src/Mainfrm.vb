@@ -84,11 +84,11 @@ Public Class Mainfrm
         Dim BackUpFileName As String
         With cmd
             .Connection = cn
-            ' The backup file name follows the pattern DBBack + dd-MMM-yyyy + "_" + hh-mm-ss, with
+            ' The backup file name follows the pattern DBBack + dd-MMM-yyyy + "_" + HH-mm-ss, with
             ' a .Bak extension added below.
             BackUpFileName = "DBBack" & _
              Format(Today, "dd-MMM-yyyy") & _
-             "_" & Format(TimeOfDay, "hh-mm-ss")
+             "_" & Format(TimeOfDay, "HH-mm-ss")
 
             ' Single quotes in the folder path are doubled so it stays one T-SQL string literal.
             ' The path is opened by the database server, not by this program, so the server must
@@ -114,8 +114,8 @@ Public Class Mainfrm
             cn = New OleDb.OleDbConnection
             CD.Title = " Select Your Backup File"
             CD.InitialDirectory = My.Application.Info.DirectoryPath
-            CD.ShowDialog()
-            ' An empty file name ends the handler before anything is sent to the server.
+            ' Cancel, or an empty file name, ends the handler before anything is sent to the server.
+            If CD.ShowDialog() <> DialogResult.OK Then Exit Sub
             If CD.FileName = "" Then Exit Sub
             ReOpenCon(cn)
             With cmd

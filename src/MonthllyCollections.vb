@@ -22,9 +22,9 @@ Friend Class MonthllyCollections
         cmdUpdate.Enabled = False
         cmdDelete.Enabled = False
     End Sub
-    Private Sub MonthllyCollections_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        ' This runs on every activation, not only the first, so it resets the month to one before
-        ' the date captured at load.
+    Private Sub MonthllyCollections_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        ' This runs when the form is first shown, after load, so later activations keep the month
+        ' the user picked.
         DTPSubsMonth.Value = DateAdd(DateInterval.Month, -1, curdate)
     End Sub
 
@@ -174,6 +174,7 @@ Friend Class MonthllyCollections
                 Else
                     MsgBox("No Such Customer Found", MsgBoxStyle.Information)
                 End If
+                dtrCustomer.Close()
 
             End If
 
@@ -217,6 +218,8 @@ Friend Class MonthllyCollections
     End Sub
 
     Private Sub DG_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellClick
+        ' Header clicks report RowIndex -1, and an empty grid has no current row.
+        If e.RowIndex < 0 Then Exit Sub
         cmdUpdate.Enabled = True
         cmdDelete.Enabled = True
         ' This is the key that the update branch of cmdUpdate_Click writes to.

@@ -97,8 +97,9 @@ Friend Class NewMonths
 
         cmd = New OleDbCommand("select min(ConDate) from tblCabCon where PartyUniqueid=" & CUID, cn)
         ReOpenCon(cn)
-        ' If the first connection falls after the 1st, days before it are never counted.
-        If cmd.ExecuteScalar > I Then
+        ' If the first connection falls after the 1st, days before it are never counted. A
+        ' customer with no connection yet gives Null, and no day of the month counts.
+        If Not IsDBNull(cmd.ExecuteScalar) AndAlso cmd.ExecuteScalar > I Then
             cmd = New OleDbCommand("select min(ConDate) from tblCabCon where PartyUniqueid=" & CUID, cn)
             I = cmd.ExecuteScalar
         End If

@@ -140,10 +140,10 @@ Public Class OpeningBalanceStyleColRPT
         Return PreparePrintDocument
     End Function
     ''' <summary>
-    ''' Runs once per page. RowIndex and PN carry state between calls, so PrepareList must run
-    ''' before each preview or print to restart at row 0 and page 1. Coordinates are in the
-    ''' printer's default unit of hundredths of an inch, so the grid bottom at 1075 is about 10.75
-    ''' inches down the page.
+    ''' Runs once per page. RowIndex and PN carry state between calls; PrepareList and the last
+    ''' page restart them at row 0 and page 1, so a print from the preview has every row.
+    ''' Coordinates are in the printer's default unit of hundredths of an inch, so the grid bottom
+    ''' at 1075 is about 10.75 inches down the page.
     ''' </summary>
     Private Sub PrintPageHandler(ByVal sender As Object, ByVal args As System.Drawing.Printing.PrintPageEventArgs)
         args.Graphics.DrawString("Page No:" & PN, New System.Drawing.Font("Tahoma", 10, FontStyle.Regular), _
@@ -247,9 +247,9 @@ Public Class OpeningBalanceStyleColRPT
                         ' A zero or negative opening balance leaves the cell blank.
                         If Val(dtRepMain.Rows(RowIndex).Item("OpeningBalance")) > 0 Then
 
-                            ' RSet pads to 4 characters and keeps only the first 4 characters of a
-                            ' longer value, so 12345 prints as 1234.
-                            rStringAdv = RSet(dtRepMain.Rows(RowIndex).Item("OpeningBalance"), 4)
+                            ' PadLeft pads to 4 characters and keeps a longer value whole, so 12345
+                            ' prints as 12345.
+                            rStringAdv = CStr(dtRepMain.Rows(RowIndex).Item("OpeningBalance")).PadLeft(4)
                             args.Graphics.DrawString(rStringAdv, New System.Drawing.Font("Tahoma", 10, FontStyle.Regular), _
                                       System.Drawing.Brushes.Black, 240, 100 + i * 20)
                         End If
@@ -261,7 +261,7 @@ Public Class OpeningBalanceStyleColRPT
 
                     If Not (IsDBNull(dtRepMain.Rows(RowIndex).Item("AddedSubs"))) Then
 
-                        rStringAdv = RSet(dtRepMain.Rows(RowIndex).Item("AddedSubs"), 4)
+                        rStringAdv = CStr(dtRepMain.Rows(RowIndex).Item("AddedSubs")).PadLeft(4)
                         ' Courier New is monospaced, so the padding right-aligns these figures.
                         args.Graphics.DrawString(rStringAdv, New System.Drawing.Font("Courier New", 10, FontStyle.Bold), _
                                         System.Drawing.Brushes.Black, 285, 100 + i * 20)
@@ -282,7 +282,7 @@ Public Class OpeningBalanceStyleColRPT
                                                System.Drawing.Brushes.Black, 460, 100 + (i - 47) * 20)
                         If Val(dtRepMain.Rows(RowIndex).Item("OpeningBalance")) > 0 Then
 
-                            rStringAdv = RSet(dtRepMain.Rows(RowIndex).Item("OpeningBalance"), 4)
+                            rStringAdv = CStr(dtRepMain.Rows(RowIndex).Item("OpeningBalance")).PadLeft(4)
                             args.Graphics.DrawString(rStringAdv, New System.Drawing.Font("Tahoma", 10, FontStyle.Regular), _
                                       System.Drawing.Brushes.Black, 590, 100 + (i - 47) * 20)
                         End If
@@ -293,7 +293,7 @@ Public Class OpeningBalanceStyleColRPT
 
                     If Not (IsDBNull(dtRepMain.Rows(RowIndex).Item("AddedSubs"))) Then
 
-                        rStringAdv = RSet(dtRepMain.Rows(RowIndex).Item("AddedSubs"), 4)
+                        rStringAdv = CStr(dtRepMain.Rows(RowIndex).Item("AddedSubs")).PadLeft(4)
                         args.Graphics.DrawString(rStringAdv, New System.Drawing.Font("Courier New", 10, FontStyle.Bold), _
                                         System.Drawing.Brushes.Black, 630, 100 + (i - 47) * 20)
                     End If
@@ -311,15 +311,16 @@ Public Class OpeningBalanceStyleColRPT
             PN = PN + 1
         Else
             args.HasMorePages = False
+            RowIndex = 0 : PN = 1
         End If
 
 
     End Sub
 
     ''' <summary>
-    ''' Runs on every activation, not only the first, and sets both dates back to today.
+    ''' Runs when the form is first shown, not on later activations, and sets both dates to today.
     ''' </summary>
-    Private Sub NewOpeningBalanceStyleColRPT_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub NewOpeningBalanceStyleColRPT_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         DTPFrom.Value = Today.Date
         DTPTo.Value = Today.Date
     End Sub

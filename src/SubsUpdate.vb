@@ -27,6 +27,10 @@ Public Class SubsUpdate
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         Dim a, b As Double
+        If Not IsNumeric(txtCurrentAmount.Text) Or Not IsNumeric(txtNewAmount.Text) Then
+            MsgBox("Enter the current and the new amount", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         a = txtCurrentAmount.Text
         b = txtNewAmount.Text
         If cn.State = ConnectionState.Open Then

@@ -34,10 +34,10 @@ Friend Class cashBookfrm
         Dim D, CountS As Short
         Dim NoOfDays As Double
         Dim OpeningDebit, OpeningCredit, ClosingDebit, ClosingCredit As Double
-        ' The day count is inclusive, so 1st to 3rd gives 3 days. If To is exactly one day before
-        ' From, the count is 0 and the loop adds no rows without any message.
+        ' The day count is inclusive, so 1st to 3rd gives 3 days. A To before From gives a count
+        ' below 1, which is refused with a message.
         NoOfDays = DateDiff(DateInterval.Day, DTPFrom.Value, DTPTo.Value) + 1
-        If NoOfDays < 0 Then
+        If NoOfDays < 1 Then
             MsgBox("Wrong Selection of Period", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -106,7 +106,7 @@ Friend Class cashBookfrm
                 DG.Rows(DG.Rows.Count - 1).Cells("Credit").Value = DRr("Amt")
                 CountS += 1
             End While
-
+            DRr.Close()
 
             cmd = New OleDb.OleDbCommand("select sum(Amt) as Credit  from Expenses where Exdate<= ?", cn)
             cmd.Parameters.Add("@dt", OleDb.OleDbType.Date).Value = dt.Date

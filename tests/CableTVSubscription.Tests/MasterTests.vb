@@ -64,6 +64,10 @@ Public Class MasterTests
                     Fire(f, "cmdAddE_Click")
                 Next
                 Assert.NotEqual(-1, f.lstExp.FindStringExact("Cable Repair"))
+                f.txtExp.Text = "Cable Repair"
+                Fire(f, "cmdAddE_Click")
+                Assert.Equal({"You have entered Duplicate"}, Messages)
+                Assert.Equal(1, Value("select count(*) from ExpType where TypeOfExp=?", "Cable Repair"))
                 f.lstExp.SelectedIndex = f.lstExp.FindStringExact("Salary")
                 f.txtExp.Text = "Staff Salary"
                 Fire(f, "cmdAddE_Click")
@@ -92,6 +96,9 @@ Public Class MasterTests
                 Fire(f, "cmdSave_Click")
                 Assert.Equal(target, Value("select AreaNo from PartyDetails where PartyUniqueId=?", party))
                 Assert.Equal(0, f.DG.Rows.Count)
+                ' Save again with no customer picked: nothing moves, and the user is told.
+                Fire(f, "cmdSave_Click")
+                Assert.Equal("Select a customer of the source area", Messages.Last)
             End Sub)
     End Sub
 
@@ -122,6 +129,8 @@ Public Class MasterTests
                 OnDialog = Sub(d)
                                Dim c = DirectCast(d, ChangeConDate)
                                c.DTPCON.Value = #3/26/2030#
+                               ' Coming back to the dialog keeps the date picked.
+                               Reactivate(c)
                                Fire(c, "cmdConDis_Click")
                            End Sub
                 Fire(f, "cmdChangeDate_Click")

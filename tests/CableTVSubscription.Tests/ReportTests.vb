@@ -14,6 +14,9 @@ Public Class ReportTests
         Return staff
     End Function
 
+    ''' <summary>The fifth digit of a balance in the first customer row of the left column.</summary>
+    Private ReadOnly FifthDigit As New Drawing.Rectangle(318, 143, 7, 11)
+
     Private Function ReportRows(ByVal report As Object) As List(Of String)
         Dim list As New List(Of String)
         For Each r As DataRow In DirectCast(Field(report, "dtRepMain"), DataTable).Rows
@@ -26,17 +29,19 @@ Public Class ReportTests
     Public Sub CollectionGuidePreviewsAndPrintsTheIncharge'sCustomersInRange()
         Run(Sub()
                 Dim staff As Integer = MakeRound("Guide", 2036)
+                Charge(Value("select PartyUniqueId from PartyDetails where PartyName=?", "Guide One"), #2/1/2036#, 12000)
                 Forms.Mainfrm.ToolStripButton4.PerformClick()
                 Dim f = Forms.CollectionGuide
                 f.cmbagent.SelectedValue = staff
                 f.txtfrom.Text = "100"
-                f.txtto.Text = "500"
+                f.txtto.Text = "20000"
                 Fire(f, "btnPreview_Click")
                 Dim areas = Rows("select AreaCode from AreaDetails where Staff_Id=? order by AreaCode", staff)
-                ' Area header rows, then that area's customers within 100 to 500; the south area
+                ' Area header rows, then that area's customers within 100 to 20000; the south area
                 ' keeps its header, its only balance (90) being out of range.
-                Assert.Equal({areas.Rows(0)(0) & "-Guide North:", "Guide One:150", "Guide Two:400", areas.Rows(1)(0) & "-Guide South:"}, ReportRows(f))
-                Assert.Equal(4, Field(f, "RowIndex"))
+                Assert.Equal({areas.Rows(0)(0) & "-Guide North:", "Guide One:12150", "Guide Two:400", areas.Rows(1)(0) & "-Guide South:"}, ReportRows(f))
+                ' Printed from the preview, the rows come again, with all five digits of 12150.
+                Assert.True(PrintedAt(f.PPD, FifthDigit))
                 Fire(f, "btnPrint_Click")
                 Assert.Empty(Messages)
             End Sub)
@@ -46,14 +51,15 @@ Public Class ReportTests
     Public Sub AreawiseCollectionPreviewsAndPrintsOneArea()
         Run(Sub()
                 MakeRound("Areawise", 2037)
+                Charge(Value("select PartyUniqueId from PartyDetails where PartyName=?", "Areawise Two"), #2/1/2037#, 12000)
                 Forms.Mainfrm.mnuAreawiseCollectionReport.PerformClick()
                 Dim f = Forms.AreawiseCollection
                 CellClick(f, GridColumn(f.DG, "AreaName").IndexOf("Areawise North"))
                 f.txtfrom.Text = "200"
-                f.txtto.Text = "500"
+                f.txtto.Text = "20000"
                 Fire(f, "btnPreview_Click")
-                Assert.Equal({f.txtAreaId.Text & "-Areawise North:", "Areawise Two:400"}, ReportRows(f))
-                Assert.Equal(2, Field(f, "RowIndex"))
+                Assert.Equal({f.txtAreaId.Text & "-Areawise North:", "Areawise Two:12400"}, ReportRows(f))
+                Assert.True(PrintedAt(f.PPD, FifthDigit))
                 Fire(f, "btnPrint_Click")
             End Sub)
     End Sub
@@ -63,18 +69,21 @@ Public Class ReportTests
         Run(Sub()
                 Dim staff As Integer = MakeRound("OpBal", 2038)
                 Dim party As Integer = Value("select PartyUniqueId from PartyDetails where PartyName=?", "OpBal One")
-                Charge(party, #2/1/2038#, 300)
+                Charge(party, #2/1/2038#, 12300)
                 Forms.Mainfrm.CollectionGuideWithOPBalToolStripMenuItem.PerformClick()
                 Dim f = Forms.OpeningBalanceStyleColRPT
                 f.cmbagent.SelectedValue = staff
                 f.DTPFrom.Value = #2/1/2038#
                 f.DTPTo.Value = #2/28/2038#
+                ' Coming back to the window keeps the period picked.
+                Reactivate(f)
                 Fire(f, "Button1_Click")
                 Dim rows = ReportRows(f)
                 Assert.Equal(5, rows.Count)
                 Assert.Equal("OpBal One:150", rows(1))
-                Assert.Equal(300, DirectCast(Field(f, "dtRepMain"), DataTable).Rows(1)("AddedSubs"))
+                Assert.Equal(12300, DirectCast(Field(f, "dtRepMain"), DataTable).Rows(1)("AddedSubs"))
                 Assert.Equal("OpBal Three:90", rows(4))
+                Assert.True(PrintedAt(f.PPD, FifthDigit))
                 Fire(f, "Button2_Click")
             End Sub)
     End Sub
@@ -171,6 +180,7 @@ Public Class ReportTests
                 MakeCustomer(area, "Still Connected", 300, 0, #1/1/2043#)
                 Dim gone As Integer = MakeCustomer(area, "Disconnected One", 300, 0, #1/1/2043#)
                 MakeCustomer(MakeArea("Status Other", staff), "Other Area", 300, 0, #1/1/2043#)
+                Rows("insert into PartyDetails (PartyUniqueId,AreaNo,PartyName,MonthlyCharges) values (?,?,?,?)", NewId("PartyDetails", "PartyUniqueId"), area, "No Connection Yet", 300)
                 Rows("insert into tblCabCon (PartyUniqueId,ConDate,ConType) values (?,?,?)", gone, #2/1/2043#, "DisConnected")
                 Forms.Mainfrm.CustomerDetailsToolStripMenuItem1.PerformClick()
                 Dim f = Forms.Customer_Details_Report

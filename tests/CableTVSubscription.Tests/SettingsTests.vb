@@ -56,6 +56,10 @@ Public Class SettingsTests
                 Dim row As Integer = GridColumn(f.DG, "MonthlyCharges").IndexOf("277")
                 Assert.Equal(2, f.DG.Item("No of Customers", row).Value)
                 CellClick(f, row)
+                f.txtNewAmount.Text = ""
+                Fire(f, "btnUpdate_Click")
+                Assert.Equal({"Enter the current and the new amount"}, Messages)
+                Messages.Clear()
                 f.txtNewAmount.Text = "288"
                 Fire(f, "btnUpdate_Click")
                 Assert.Equal({"2 Subscribtions Updated"}, Messages)
@@ -72,13 +76,19 @@ Public Class SettingsTests
                 Assert.Equal({"Database Backup Completed"}, Messages)
                 Dim backup As String = IO.Directory.GetFiles(IO.Path.GetDirectoryName(folder), "DBBack*.Bak").Except(before).Single()
                 MakeStaff("After Backup")
+                ' The backup is typed as the file name, and Open clicked.
                 OnDialog = Sub(d)
-                               Forms.Mainfrm.CD.FileName = backup
-                               d.DialogResult = DialogResult.OK
+                               d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "OpenFileDialog1").Text = backup
+                               d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                            End Sub
                 Forms.Mainfrm.RestoreToolStripMenuItem.PerformClick()
                 Assert.Equal("Database Restore Completed", Messages.Last)
                 Assert.Equal(0, Value("select count(*) from Staff_Details where Staff_Name=?", "After Backup"))
+                ' Restore again, cancelled: the database stays as it is.
+                MakeStaff("After Restore")
+                OnDialog = Sub(d) d.Close()
+                Forms.Mainfrm.RestoreToolStripMenuItem.PerformClick()
+                Assert.Equal(1, Value("select count(*) from Staff_Details where Staff_Name=?", "After Restore"))
                 IO.File.Delete(backup)
             End Sub)
     End Sub

@@ -7,6 +7,8 @@ Public Class TransactionTests
                 Collect(party, #1/5/2031#, 250)
                 Forms.Mainfrm.CollectionEntryToolStripMenuItem.PerformClick()
                 Dim f = Forms.MonthllyCollections
+                ' A header click on the empty grid does nothing.
+                CellClick(f, -1)
                 f.txtPartyNo.Text = party
                 Enter(f, "txtPartyNo_KeyPress")
                 Assert.Equal("Murugan", f.txtPartyName.Text)
@@ -14,9 +16,13 @@ Public Class TransactionTests
                 Fire(f, "cmdNew_Click")
                 f.txtPartyNo.Text = party
                 f.DTPCollDate.Value = #2/3/2031#
+                f.DTPSubsMonth.Value = #1/1/2031#
+                ' Coming back to the window keeps the month picked.
+                Reactivate(f)
                 f.txtCollectedAmt.Text = "100"
                 Fire(f, "cmdUpdate_Click")
                 Assert.Equal(2, f.DG.Rows.Count)
+                Assert.Equal("01-Jan-2031", Value("select SubsMonth from CMCollection where PartyUniqueId=? and ColDate=?", party, #2/3/2031#))
                 f.DG.CurrentCell = f.DG.Item("ColAmount", 0)
                 CellClick(f, 0)
                 f.txtPartyNo.Text = party
@@ -62,6 +68,10 @@ Public Class TransactionTests
                 Assert.Equal(150.0, f.ComputeSubs(#6/15/2033#, midMonth, 300))
                 ' Connected 1st to 10th and 21st to 30th: 20 of 30 days.
                 Assert.Equal(200.0, f.ComputeSubs(#6/15/2033#, broken, 300))
+                ' A customer with no connection yet is not charged.
+                Dim unconnected As Integer = NewId("PartyDetails", "PartyUniqueId")
+                Rows("insert into PartyDetails (PartyUniqueId,PartyId,AreaNo,PartyName,MonthlyCharges) values (?,?,?,?,?)", unconnected, unconnected, area, "Not Yet", 300)
+                Assert.Equal(0.0, f.ComputeSubs(#6/15/2033#, unconnected, 300))
             End Sub)
     End Sub
 
@@ -91,6 +101,11 @@ Public Class TransactionTests
                 Fire(f, "cmdDelete_Click")
                 Assert.Equal(1, Value("select count(*) from Expenses where ExDate=?", Today))
                 Assert.Equal("1 Row Deleted", Messages.Last)
+                ' A date picked after New gets that day's own serial number: the day's first is 1.
+                Fire(f, "cmdNew_Click")
+                f.DTPEDate.Value = #5/5/2045#
+                Fire(f, "cmdsave_Click")
+                Assert.Equal(1, Value("select SNo from Expenses where ExDate=?", #5/5/2045#))
             End Sub)
     End Sub
 

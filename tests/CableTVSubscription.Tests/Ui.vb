@@ -109,6 +109,28 @@ Module Ui
         Fire(target, handler, New KeyPressEventArgs(ChrW(13)))
     End Sub
 
+    ''' <summary>Raises the form's Activated event, as coming back to its window does.</summary>
+    Public Sub Reactivate(ByVal f As Form)
+        f.GetType.GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Prints the preview's document again, as the preview's own Print button does, and tells
+    ''' whether anything dark is drawn in the rectangle (hundredths of an inch) of its first page.
+    ''' </summary>
+    Public Function PrintedAt(ByVal ppd As PrintPreviewDialog, ByVal area As Drawing.Rectangle) As Boolean
+        Dim pc As New Drawing.Printing.PreviewPrintController
+        ppd.Document.PrintController = pc
+        ppd.Document.Print()
+        Dim page As Drawing.Bitmap = pc.GetPreviewPageInfo()(0).Image
+        For x As Integer = area.Left To area.Right
+            For y As Integer = area.Top To area.Bottom
+                If page.GetPixel(x, y).GetBrightness < 0.5 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
         Return target.GetType.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
