@@ -103,7 +103,7 @@ Friend Class AreaDetails
     End Sub
 
 
-    Private Sub frmArea_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub AreaDetails_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim Dr As OleDbDataReader
         Dim DT As DataTable
 

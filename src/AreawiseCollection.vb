@@ -303,7 +303,7 @@ Public Class AreawiseCollection
     End Sub
 
 
-    Private Sub frmAgentwiseCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub AreawiseCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 
         LoadArea()

@@ -12,7 +12,7 @@ Public Class CollectionAgents
     ''' </summary>
     Private CurStaffId As Integer
 
-    Private Sub AgentDetailsfrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CollectionAgents_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ShowAgentList()
     End Sub
     ''' <summary>

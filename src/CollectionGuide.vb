@@ -207,7 +207,7 @@ Public Class CollectionGuide
             RowIndex = 0 : PN = 1
         End If
     End Sub
-    Private Sub frmAgentwiseCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub CollectionGuide_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         If cn.State = ConnectionState.Open Then
             cn.Close()
         End If

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Public Class CustomerAreaTransferfrm
 
 
-    Private Sub cmbArea_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbSourceArea.SelectedIndexChanged
+    Private Sub cmbSourceArea_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbSourceArea.SelectedIndexChanged
 
     End Sub
     Private Sub DispParty()
@@ -20,7 +20,7 @@ Public Class CustomerAreaTransferfrm
         DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
     End Sub
 
-    Private Sub frmCustomer_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub CustomerAreaTransferfrm_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter (13) moves focus like Tab, and the key is then swallowed.
         If KeyAscii = 13 Then
@@ -59,7 +59,7 @@ Public Class CustomerAreaTransferfrm
         txtPartyName.Focus()
         txtPartyName.SelectAll()
     End Sub
-    Private Sub frmCustomer_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub CustomerAreaTransferfrm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ReOpenCon(cn)
         cmd = New OleDbCommand("select * from AreaDetails", cn)
         Dim dr As OleDbDataReader
@@ -82,7 +82,7 @@ Public Class CustomerAreaTransferfrm
         cmbNewArea.DisplayMember = "AreaName"
     End Sub
 
-    Private Sub txtPartyName_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPartyName.KeyPress
+    Private Sub txtPartyName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPartyName.KeyPress
         If Asc(e.KeyChar) = 13 Then
             txtMonthlyCharges.Focus()
             txtMonthlyCharges.SelectionStart = 0

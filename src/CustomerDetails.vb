@@ -6,7 +6,7 @@ Public Class CustomerDetails
     Public CurPartyUniqueId As Double
     Private IsNew As Boolean
 
-    Private Sub frmCustomer_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub CustomerDetails_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ReOpenCon(cn)
         cmd = New OleDbCommand("select * from AreaDetails", cn)
         Dim dr As OleDbDataReader

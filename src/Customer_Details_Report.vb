@@ -3,7 +3,7 @@ Public Class Customer_Details_Report
     Private chkArea As DataGridViewCheckBoxColumn
     Private chkStatus As DataGridViewCheckBoxColumn
 
-    Private Sub PartyDetailedCollectionReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Customer_Details_Report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ReOpenCon(cn)
         cmd = New OleDbCommand("select AreaCode,AreaName from AreaDetails order by AreaCode", cn)
         Dim rs As OleDbDataReader = cmd.ExecuteReader

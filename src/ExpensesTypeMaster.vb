@@ -78,7 +78,7 @@ Friend Class ExpensesTypeMaster
 		
 	End Sub
 	
-	Private Sub frmExpensesMaster_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub ExpensesTypeMaster_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		fraExp.Visible = True
 		LoadExpData()
 	End Sub

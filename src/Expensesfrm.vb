@@ -136,7 +136,7 @@ Friend Class Expensesfrm
         End If
     End Sub
 
-    Private Sub frmExpenses_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub Expensesfrm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         bdlist.Visible = False
         DTPEDate.Value = CurDate
         cmdSave.Enabled = False

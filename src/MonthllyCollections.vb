@@ -28,7 +28,7 @@ Friend Class MonthllyCollections
         DTPSubsMonth.Value = DateAdd(DateInterval.Month, -1, curdate)
     End Sub
 
-    Private Sub frmMonthllyCollection_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub MonthllyCollections_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         If KeyAscii = 13 Then
             ' Setting this to zero and marking the key handled keeps Enter from reaching the
@@ -121,7 +121,7 @@ Friend Class MonthllyCollections
    
   
 
-    Private Sub frmMonthllyCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub MonthllyCollections_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim ctr As Object
         curdate = Now
         For Each ctr In Me.Controls

@@ -8,7 +8,7 @@ Friend Class NewMonths
     Dim IsDispPL As Boolean
     Dim IsNew As Boolean
     Dim mg As String
-	Private Sub frmAddNewMonthCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub NewMonths_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         CurDate = Now
         ShowMC()
 
@@ -24,7 +24,7 @@ Friend Class NewMonths
         DG.Columns("DCMON").HeaderText = "Month"
         DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddNewMonth.Click
+    Private Sub cmdAddNewMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddNewMonth.Click
         Dim CurMonth As Date
         Dim PMSubs As Double
         ReOpenCon(cn)

@@ -320,12 +320,12 @@ Public Class OpeningBalanceStyleColRPT
     ''' <summary>
     ''' Runs when the form is first shown, not on later activations, and sets both dates to today.
     ''' </summary>
-    Private Sub NewOpeningBalanceStyleColRPT_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub OpeningBalanceStyleColRPT_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         DTPFrom.Value = Today.Date
         DTPTo.Value = Today.Date
     End Sub
 
-    Private Sub frmAgentwiseCollection_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub OpeningBalanceStyleColRPT_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus to the next control, and Escape closes the form.
         If KeyAscii = 13 Then
@@ -344,7 +344,7 @@ Public Class OpeningBalanceStyleColRPT
         End If
     End Sub
 
-    Private Sub frmAgentwiseCollection_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub OpeningBalanceStyleColRPT_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         ' Reopens the shared connection with constr, so later commands find it open.
         If cn.State = ConnectionState.Open Then cn.Close()

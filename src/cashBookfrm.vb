@@ -18,7 +18,7 @@ Friend Class cashBookfrm
     End Sub
 
 
-    Private Sub frmCashBook_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub cashBookfrm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         DG.Columns.Clear()
         DG.Rows.Clear()
         DG.Columns.Add("Date", "Date")
