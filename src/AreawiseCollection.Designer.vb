@@ -31,7 +31,7 @@ Partial Class AreawiseCollection
         Me.btnPreview = New System.Windows.Forms.Button
         Me.txtto = New System.Windows.Forms.TextBox
         Me.txtfrom = New System.Windows.Forms.TextBox
-        Me.txtStaffName = New System.Windows.Forms.TextBox
+        Me.txtAreaName = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
@@ -98,13 +98,13 @@ Partial Class AreawiseCollection
         Me.txtfrom.Text = "1"
         Me.txtfrom.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'txtStaffName
+        'txtAreaName
         '
-        Me.txtStaffName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtStaffName.Location = New System.Drawing.Point(180, 42)
-        Me.txtStaffName.Name = "txtStaffName"
-        Me.txtStaffName.Size = New System.Drawing.Size(241, 22)
-        Me.txtStaffName.TabIndex = 39
+        Me.txtAreaName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAreaName.Location = New System.Drawing.Point(180, 42)
+        Me.txtAreaName.Name = "txtAreaName"
+        Me.txtAreaName.Size = New System.Drawing.Size(241, 22)
+        Me.txtAreaName.TabIndex = 39
         '
         'Label2
         '
@@ -198,7 +198,7 @@ Partial Class AreawiseCollection
         Me.Controls.Add(Me.btnPreview)
         Me.Controls.Add(Me.txtto)
         Me.Controls.Add(Me.txtfrom)
-        Me.Controls.Add(Me.txtStaffName)
+        Me.Controls.Add(Me.txtAreaName)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label3)
@@ -217,7 +217,7 @@ Partial Class AreawiseCollection
     Friend WithEvents btnPreview As System.Windows.Forms.Button
     Friend WithEvents txtto As System.Windows.Forms.TextBox
     Friend WithEvents txtfrom As System.Windows.Forms.TextBox
-    Friend WithEvents txtStaffName As System.Windows.Forms.TextBox
+    Friend WithEvents txtAreaName As System.Windows.Forms.TextBox
     Public WithEvents Label2 As System.Windows.Forms.Label
     Public WithEvents Label1 As System.Windows.Forms.Label
     Public WithEvents Label3 As System.Windows.Forms.Label

@@ -130,7 +130,7 @@ Public Class AreawiseCollection
         New Font("Tahoma", 10, FontStyle.Regular), _
         Brushes.Black, 650, 75)
 
-        args.Graphics.DrawString("Area Name :" & txtStaffName.Text, _
+        args.Graphics.DrawString("Area Name :" & txtAreaName.Text, _
         New Font("Arial", 10, FontStyle.Regular), _
         Brushes.Black, 70, 75)
 
@@ -355,10 +355,10 @@ Public Class AreawiseCollection
             Exit Sub
         End If
 
-        ' The hidden txtAreaId carries the code used by PrepareList. txtStaffName shows the area
+        ' The hidden txtAreaId carries the code used by PrepareList. txtAreaName shows the area
         ' name printed in the page header.
         txtAreaId.Text = DG.Item("AreaCode", index).Value
-        txtStaffName.Text = DG.Item("AreaName", index).Value
+        txtAreaName.Text = DG.Item("AreaName", index).Value
 
     End Sub
 End Class

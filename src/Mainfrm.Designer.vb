@@ -35,7 +35,7 @@ Partial Class Mainfrm
         Me.TransactionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CollectionEntryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewMonthsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExpensesEntryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EditAddedSubscriptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CollectionGuideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -44,7 +44,7 @@ Partial Class Mainfrm
         Me.mnuAreawiseCollectionReport = New System.Windows.Forms.ToolStripMenuItem
         Me.CustomerWiseMonthWiseCollectionReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DetailedCollectionReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.CustomerDetailsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CustomerDetailsReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CollectionGuideWithOPBalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UserAccountsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -58,11 +58,11 @@ Partial Class Mainfrm
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CD = New System.Windows.Forms.OpenFileDialog
         Me.lblCompanyName = New System.Windows.Forms.ToolStripLabel
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton
+        Me.CustomerToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.CollectionToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.CollReportToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.CashBookToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ExpensesToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.StatusStrip.SuspendLayout()
         Me.MenuStrip.SuspendLayout()
@@ -132,7 +132,7 @@ Partial Class Mainfrm
         '
         'TransactionsToolStripMenuItem
         '
-        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CollectionEntryToolStripMenuItem, Me.NewMonthsToolStripMenuItem, Me.ToolStripMenuItem1, Me.EditAddedSubscriptionsToolStripMenuItem})
+        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CollectionEntryToolStripMenuItem, Me.NewMonthsToolStripMenuItem, Me.ExpensesEntryToolStripMenuItem, Me.EditAddedSubscriptionsToolStripMenuItem})
         Me.TransactionsToolStripMenuItem.Name = "TransactionsToolStripMenuItem"
         Me.TransactionsToolStripMenuItem.Size = New System.Drawing.Size(86, 20)
         Me.TransactionsToolStripMenuItem.Text = "Transactions"
@@ -149,11 +149,11 @@ Partial Class Mainfrm
         Me.NewMonthsToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
         Me.NewMonthsToolStripMenuItem.Text = "New Months"
         '
-        'ToolStripMenuItem1
+        'ExpensesEntryToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(206, 22)
-        Me.ToolStripMenuItem1.Text = "Expenses Entry"
+        Me.ExpensesEntryToolStripMenuItem.Name = "ExpensesEntryToolStripMenuItem"
+        Me.ExpensesEntryToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
+        Me.ExpensesEntryToolStripMenuItem.Text = "Expenses Entry"
         '
         'EditAddedSubscriptionsToolStripMenuItem
         '
@@ -163,7 +163,7 @@ Partial Class Mainfrm
         '
         'ReportsToolStripMenuItem
         '
-        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CollectionGuideToolStripMenuItem, Me.mnuAreawiseCollectionReport, Me.CollectionGuideWithOPBalToolStripMenuItem, Me.CashBookToolStripMenuItem, Me.CollectionReportToolStripMenuItem, Me.CustomerWiseMonthWiseCollectionReportToolStripMenuItem, Me.DetailedCollectionReportToolStripMenuItem, Me.CustomerDetailsToolStripMenuItem1})
+        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CollectionGuideToolStripMenuItem, Me.mnuAreawiseCollectionReport, Me.CollectionGuideWithOPBalToolStripMenuItem, Me.CashBookToolStripMenuItem, Me.CollectionReportToolStripMenuItem, Me.CustomerWiseMonthWiseCollectionReportToolStripMenuItem, Me.DetailedCollectionReportToolStripMenuItem, Me.CustomerDetailsReportToolStripMenuItem})
         Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
         Me.ReportsToolStripMenuItem.Size = New System.Drawing.Size(59, 20)
         Me.ReportsToolStripMenuItem.Text = "Reports"
@@ -204,11 +204,11 @@ Partial Class Mainfrm
         Me.DetailedCollectionReportToolStripMenuItem.Size = New System.Drawing.Size(312, 22)
         Me.DetailedCollectionReportToolStripMenuItem.Text = "Detailed Collection Report"
         '
-        'CustomerDetailsToolStripMenuItem1
+        'CustomerDetailsReportToolStripMenuItem
         '
-        Me.CustomerDetailsToolStripMenuItem1.Name = "CustomerDetailsToolStripMenuItem1"
-        Me.CustomerDetailsToolStripMenuItem1.Size = New System.Drawing.Size(312, 22)
-        Me.CustomerDetailsToolStripMenuItem1.Text = "Customer Details "
+        Me.CustomerDetailsReportToolStripMenuItem.Name = "CustomerDetailsReportToolStripMenuItem"
+        Me.CustomerDetailsReportToolStripMenuItem.Size = New System.Drawing.Size(312, 22)
+        Me.CustomerDetailsReportToolStripMenuItem.Text = "Customer Details "
         '
         'CollectionGuideWithOPBalToolStripMenuItem
         '
@@ -289,49 +289,49 @@ Partial Class Mainfrm
         Me.lblCompanyName.Name = "lblCompanyName"
         Me.lblCompanyName.Size = New System.Drawing.Size(0, 22)
         '
-        'ToolStripButton1
+        'CustomerToolStripButton
         '
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(79, 22)
-        Me.ToolStripButton1.Text = "Customer"
+        Me.CustomerToolStripButton.Image = CType(resources.GetObject("CustomerToolStripButton.Image"), System.Drawing.Image)
+        Me.CustomerToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CustomerToolStripButton.Name = "CustomerToolStripButton"
+        Me.CustomerToolStripButton.Size = New System.Drawing.Size(79, 22)
+        Me.CustomerToolStripButton.Text = "Customer"
         '
-        'ToolStripButton2
+        'CollectionToolStripButton
         '
-        Me.ToolStripButton2.Image = CType(resources.GetObject("ToolStripButton2.Image"), System.Drawing.Image)
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(81, 22)
-        Me.ToolStripButton2.Text = "Collection"
+        Me.CollectionToolStripButton.Image = CType(resources.GetObject("CollectionToolStripButton.Image"), System.Drawing.Image)
+        Me.CollectionToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CollectionToolStripButton.Name = "CollectionToolStripButton"
+        Me.CollectionToolStripButton.Size = New System.Drawing.Size(81, 22)
+        Me.CollectionToolStripButton.Text = "Collection"
         '
-        'ToolStripButton4
+        'CollReportToolStripButton
         '
-        Me.ToolStripButton4.Image = CType(resources.GetObject("ToolStripButton4.Image"), System.Drawing.Image)
-        Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton4.Name = "ToolStripButton4"
-        Me.ToolStripButton4.Size = New System.Drawing.Size(86, 22)
-        Me.ToolStripButton4.Text = "Coll Report"
+        Me.CollReportToolStripButton.Image = CType(resources.GetObject("CollReportToolStripButton.Image"), System.Drawing.Image)
+        Me.CollReportToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CollReportToolStripButton.Name = "CollReportToolStripButton"
+        Me.CollReportToolStripButton.Size = New System.Drawing.Size(86, 22)
+        Me.CollReportToolStripButton.Text = "Coll Report"
         '
-        'ToolStripButton3
+        'CashBookToolStripButton
         '
-        Me.ToolStripButton3.Image = CType(resources.GetObject("ToolStripButton3.Image"), System.Drawing.Image)
-        Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton3.Name = "ToolStripButton3"
-        Me.ToolStripButton3.Size = New System.Drawing.Size(83, 22)
-        Me.ToolStripButton3.Text = "Cash Book"
+        Me.CashBookToolStripButton.Image = CType(resources.GetObject("CashBookToolStripButton.Image"), System.Drawing.Image)
+        Me.CashBookToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CashBookToolStripButton.Name = "CashBookToolStripButton"
+        Me.CashBookToolStripButton.Size = New System.Drawing.Size(83, 22)
+        Me.CashBookToolStripButton.Text = "Cash Book"
         '
-        'ToolStripButton5
+        'ExpensesToolStripButton
         '
-        Me.ToolStripButton5.Image = CType(resources.GetObject("ToolStripButton5.Image"), System.Drawing.Image)
-        Me.ToolStripButton5.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton5.Name = "ToolStripButton5"
-        Me.ToolStripButton5.Size = New System.Drawing.Size(74, 22)
-        Me.ToolStripButton5.Text = "Expenses"
+        Me.ExpensesToolStripButton.Image = CType(resources.GetObject("ExpensesToolStripButton.Image"), System.Drawing.Image)
+        Me.ExpensesToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ExpensesToolStripButton.Name = "ExpensesToolStripButton"
+        Me.ExpensesToolStripButton.Size = New System.Drawing.Size(74, 22)
+        Me.ExpensesToolStripButton.Text = "Expenses"
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lblCompanyName, Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton4, Me.ToolStripButton3, Me.ToolStripButton5})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lblCompanyName, Me.CustomerToolStripButton, Me.CollectionToolStripButton, Me.CollReportToolStripButton, Me.CashBookToolStripButton, Me.ExpensesToolStripButton})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(863, 25)
@@ -386,23 +386,23 @@ Partial Class Mainfrm
     Friend WithEvents CD As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SubscriptionUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExpensesMasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpensesEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CashBookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CollectionReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CompanyDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CustomerWiseMonthWiseCollectionReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CustomerAreaTransferToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DetailedCollectionReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CustomerDetailsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomerDetailsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAreawiseCollectionReport As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CollectionGuideWithOPBalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditAddedSubscriptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lblCompanyName As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CustomerToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CollectionToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CollReportToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CashBookToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ExpensesToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
 
 End Class

@@ -146,7 +146,7 @@ Public Class Mainfrm
     End Sub
 
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ExpensesEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpensesEntryToolStripMenuItem.Click
         Expensesfrm.MdiParent = Me
         Expensesfrm.StartPosition = FormStartPosition.CenterScreen
         Expensesfrm.Show()
@@ -186,7 +186,7 @@ Public Class Mainfrm
     End Sub
 
 
-    Private Sub CustomerDetailsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerDetailsToolStripMenuItem1.Click
+    Private Sub CustomerDetailsReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerDetailsReportToolStripMenuItem.Click
         Customer_Details_Report.MdiParent = Me
         Customer_Details_Report.StartPosition = FormStartPosition.CenterScreen
         Customer_Details_Report.Show()
@@ -196,13 +196,13 @@ Public Class Mainfrm
     ''' The toolbar buttons share default instances with the matching menu items, so either path
     ''' shows the same form.
     ''' </summary>
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub CustomerToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerToolStripButton.Click
         CustomerDetails.MdiParent = Me
         CustomerDetails.StartPosition = FormStartPosition.CenterScreen
         CustomerDetails.Show()
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+    Private Sub CollectionToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollectionToolStripButton.Click
         MonthllyCollections.MdiParent = Me
         MonthllyCollections.StartPosition = FormStartPosition.CenterScreen
         MonthllyCollections.Show()
@@ -212,18 +212,18 @@ Public Class Mainfrm
     ''' The "Coll Report" button opens CollectionGuide, the same form as the Collection Guide menu
     ''' item.
     ''' </summary>
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub CollReportToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollReportToolStripButton.Click
         CollectionGuide.MdiParent = Me
         CollectionGuide.Show()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub CashBookToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashBookToolStripButton.Click
         cashBookfrm.MdiParent = Me
         cashBookfrm.StartPosition = FormStartPosition.CenterScreen
         cashBookfrm.Show()
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+    Private Sub ExpensesToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpensesToolStripButton.Click
         Expensesfrm.MdiParent = Me
         Expensesfrm.StartPosition = FormStartPosition.CenterScreen
         Expensesfrm.Show()

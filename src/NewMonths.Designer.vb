@@ -35,7 +35,7 @@ Partial Class NewMonths
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label13 = New System.Windows.Forms.Label
         Me.cmdAddNewMonth = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.cmdDeleteMonth = New System.Windows.Forms.Button
         Me.cmdAddNew = New System.Windows.Forms.Button
         Me.cmdDelete = New System.Windows.Forms.Button
         Me.PB = New System.Windows.Forms.ProgressBar
@@ -115,9 +115,9 @@ Partial Class NewMonths
         Me.cmdAddNewMonth.Cursor = System.Windows.Forms.Cursors.Default
         Me.cmdAddNewMonth.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdAddNewMonth.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.cmdAddNewMonth.Image = CType(resources.GetObject("cmdAddNew1.Image"), System.Drawing.Image)
+        Me.cmdAddNewMonth.Image = CType(resources.GetObject("cmdAddNewMonth.Image"), System.Drawing.Image)
         Me.cmdAddNewMonth.Location = New System.Drawing.Point(123, 107)
-        Me.cmdAddNewMonth.Name = "cmdAddNew1"
+        Me.cmdAddNewMonth.Name = "cmdAddNewMonth"
         Me.cmdAddNewMonth.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.cmdAddNewMonth.Size = New System.Drawing.Size(66, 60)
         Me.cmdAddNewMonth.TabIndex = 24
@@ -126,22 +126,22 @@ Partial Class NewMonths
         Me.cmdAddNewMonth.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.cmdAddNewMonth.UseVisualStyleBackColor = False
         '
-        'Button2
+        'cmdDeleteMonth
         '
-        Me.Button2.BackColor = System.Drawing.Color.White
-        Me.Button2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Button2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button2.Image = CType(resources.GetObject("Button2.Image"), System.Drawing.Image)
-        Me.Button2.Location = New System.Drawing.Point(195, 107)
-        Me.Button2.Name = "Button2"
-        Me.Button2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Button2.Size = New System.Drawing.Size(58, 60)
-        Me.Button2.TabIndex = 23
-        Me.Button2.Text = "&Delete"
-        Me.Button2.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.Button2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.cmdDeleteMonth.BackColor = System.Drawing.Color.White
+        Me.cmdDeleteMonth.Cursor = System.Windows.Forms.Cursors.Default
+        Me.cmdDeleteMonth.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdDeleteMonth.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmdDeleteMonth.Image = CType(resources.GetObject("cmdDeleteMonth.Image"), System.Drawing.Image)
+        Me.cmdDeleteMonth.Location = New System.Drawing.Point(195, 107)
+        Me.cmdDeleteMonth.Name = "cmdDeleteMonth"
+        Me.cmdDeleteMonth.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.cmdDeleteMonth.Size = New System.Drawing.Size(58, 60)
+        Me.cmdDeleteMonth.TabIndex = 23
+        Me.cmdDeleteMonth.Text = "&Delete"
+        Me.cmdDeleteMonth.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.cmdDeleteMonth.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdDeleteMonth.UseVisualStyleBackColor = False
         '
         'cmdAddNew
         '
@@ -237,7 +237,7 @@ Partial Class NewMonths
         Me.Controls.Add(Me.PB)
         Me.Controls.Add(Me.DTPCollMonth)
         Me.Controls.Add(Me.cmdAddNewMonth)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.cmdDeleteMonth)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.cmdAddNew)
@@ -254,7 +254,7 @@ Partial Class NewMonths
     Friend WithEvents DTPCollMonth As System.Windows.Forms.DateTimePicker
     Public WithEvents cmdAddNewMonth As System.Windows.Forms.Button
     Public WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Public WithEvents Button2 As System.Windows.Forms.Button
+    Public WithEvents cmdDeleteMonth As System.Windows.Forms.Button
     Public WithEvents Label2 As System.Windows.Forms.Label
     Public WithEvents Label3 As System.Windows.Forms.Label
     Public WithEvents cmdAddNew As System.Windows.Forms.Button

@@ -71,7 +71,7 @@ Friend Class NewMonths
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cmdDeleteMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteMonth.Click
         ' Removes every charge in the picked month, so that month can be added again.
         cmd = New OleDbCommand("delete from CMonSubs where year(ColMonth)=" & Year(DTPCollMonth.Value) & " and month(colmonth)=" & Month(DTPCollMonth.Value), cn)
         cmd.ExecuteNonQuery()

@@ -23,9 +23,9 @@ Partial Class OpeningBalanceStyleColRPT
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OpeningBalanceStyleColRPT))
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.btnPrint = New System.Windows.Forms.Button
         Me.PPC = New System.Windows.Forms.PrintPreviewControl
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnPreview = New System.Windows.Forms.Button
         Me.txtto = New System.Windows.Forms.TextBox
         Me.txtfrom = New System.Windows.Forms.TextBox
         Me.PPD = New System.Windows.Forms.PrintPreviewDialog
@@ -39,15 +39,15 @@ Partial Class OpeningBalanceStyleColRPT
         Me.cmbagent = New System.Windows.Forms.ComboBox
         Me.SuspendLayout()
         '
-        'Button2
+        'btnPrint
         '
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(212, 143)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(109, 36)
-        Me.Button2.TabIndex = 45
-        Me.Button2.Text = "Print"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Location = New System.Drawing.Point(212, 143)
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Size = New System.Drawing.Size(109, 36)
+        Me.btnPrint.TabIndex = 45
+        Me.btnPrint.Text = "Print"
+        Me.btnPrint.UseVisualStyleBackColor = True
         '
         'PPC
         '
@@ -57,15 +57,15 @@ Partial Class OpeningBalanceStyleColRPT
         Me.PPC.Size = New System.Drawing.Size(294, 67)
         Me.PPC.TabIndex = 43
         '
-        'Button1
+        'btnPreview
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(354, 143)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(106, 36)
-        Me.Button1.TabIndex = 44
-        Me.Button1.Text = " Preview"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnPreview.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPreview.Location = New System.Drawing.Point(354, 143)
+        Me.btnPreview.Name = "btnPreview"
+        Me.btnPreview.Size = New System.Drawing.Size(106, 36)
+        Me.btnPreview.TabIndex = 44
+        Me.btnPreview.Text = " Preview"
+        Me.btnPreview.UseVisualStyleBackColor = True
         '
         'txtto
         '
@@ -202,9 +202,9 @@ Partial Class OpeningBalanceStyleColRPT
         Me.Controls.Add(Me.DTPTo)
         Me.Controls.Add(Me.DTPFrom)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btnPrint)
         Me.Controls.Add(Me.PPC)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnPreview)
         Me.Controls.Add(Me.txtto)
         Me.Controls.Add(Me.txtfrom)
         Me.Controls.Add(Me.Label2)
@@ -216,9 +216,9 @@ Partial Class OpeningBalanceStyleColRPT
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
     Friend WithEvents PPC As System.Windows.Forms.PrintPreviewControl
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnPreview As System.Windows.Forms.Button
     Friend WithEvents txtto As System.Windows.Forms.TextBox
     Friend WithEvents txtfrom As System.Windows.Forms.TextBox
     Friend WithEvents PPD As System.Windows.Forms.PrintPreviewDialog

@@ -365,7 +365,7 @@ Public Class OpeningBalanceStyleColRPT
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
         Call PrepareList()
         ' A new PrintDocument is built each time, so handlers never accumulate.
         PPD.Document = PreparePrintDocument()
@@ -374,7 +374,7 @@ Public Class OpeningBalanceStyleColRPT
         PPD.ShowDialog()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Call PrepareList()
         ' The handler is attached only for this Print call and removed after it, so repeated
         ' clicks never stack handlers on the shared prn.

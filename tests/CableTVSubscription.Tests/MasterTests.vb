@@ -106,7 +106,7 @@ Public Class MasterTests
     Public Sub CustomerDetailsAddsACustomerWithItsConnectionHistory()
         Run(Sub()
                 Dim area As Integer = MakeArea("Customer Area", MakeStaff("Customer Staff"))
-                Forms.Mainfrm.ToolStripButton1.PerformClick()
+                Forms.Mainfrm.CustomerToolStripButton.PerformClick()
                 Dim f = Forms.CustomerDetails
                 f.cmbArea.SelectedValue = area
                 Fire(f, "cmbArea_SelectionChangeCommitted")
@@ -138,7 +138,7 @@ Public Class MasterTests
                 ' Connected 1st to 10th and 26th to 31st: 16 of 31 days of 310.
                 Assert.Equal(160.0, Forms.NewMonths.ComputeSubs(#3/5/2030#, party, 310))
                 ' Collection Entry finds it with its balance.
-                Forms.Mainfrm.ToolStripButton2.PerformClick()
+                Forms.Mainfrm.CollectionToolStripButton.PerformClick()
                 Forms.MonthllyCollections.txtPartyNo.Text = party
                 Enter(Forms.MonthllyCollections, "txtPartyNo_KeyPress")
                 Assert.Equal("Lakshmi", Forms.MonthllyCollections.txtPartyName.Text)

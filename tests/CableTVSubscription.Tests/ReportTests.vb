@@ -30,7 +30,7 @@ Public Class ReportTests
         Run(Sub()
                 Dim staff As Integer = MakeRound("Guide", 2036)
                 Charge(Value("select PartyUniqueId from PartyDetails where PartyName=?", "Guide One"), #2/1/2036#, 12000)
-                Forms.Mainfrm.ToolStripButton4.PerformClick()
+                Forms.Mainfrm.CollReportToolStripButton.PerformClick()
                 Dim f = Forms.CollectionGuide
                 f.cmbagent.SelectedValue = staff
                 f.txtfrom.Text = "100"
@@ -77,14 +77,14 @@ Public Class ReportTests
                 f.DTPTo.Value = #2/28/2038#
                 ' Coming back to the window keeps the period picked.
                 Reactivate(f)
-                Fire(f, "Button1_Click")
+                Fire(f, "btnPreview_Click")
                 Dim rows = ReportRows(f)
                 Assert.Equal(5, rows.Count)
                 Assert.Equal("OpBal One:150", rows(1))
                 Assert.Equal(12300, DirectCast(Field(f, "dtRepMain"), DataTable).Rows(1)("AddedSubs"))
                 Assert.Equal("OpBal Three:90", rows(4))
                 Assert.True(PrintedAt(f.PPD, FifthDigit))
-                Fire(f, "Button2_Click")
+                Fire(f, "btnPrint_Click")
             End Sub)
     End Sub
 
@@ -96,7 +96,7 @@ Public Class ReportTests
                 Collect(party, #3/1/2039#, 500)
                 Collect(party, #3/2/2039#, 100)
                 Rows("insert into Expenses (ExDate,SNo,BillDet,Amt) values (?,?,?,?)", #3/2/2039#, 1, "Repair", 30)
-                Forms.Mainfrm.ToolStripButton3.PerformClick()
+                Forms.Mainfrm.CashBookToolStripButton.PerformClick()
                 Dim f = Forms.cashBookfrm
                 f.DTPFrom.Value = #3/1/2039#
                 f.DTPTo.Value = #3/2/2039#
@@ -182,7 +182,7 @@ Public Class ReportTests
                 MakeCustomer(MakeArea("Status Other", staff), "Other Area", 300, 0, #1/1/2043#)
                 Rows("insert into PartyDetails (PartyUniqueId,AreaNo,PartyName,MonthlyCharges) values (?,?,?,?)", NewId("PartyDetails", "PartyUniqueId"), area, "No Connection Yet", 300)
                 Rows("insert into tblCabCon (PartyUniqueId,ConDate,ConType) values (?,?,?)", gone, #2/1/2043#, "DisConnected")
-                Forms.Mainfrm.CustomerDetailsToolStripMenuItem1.PerformClick()
+                Forms.Mainfrm.CustomerDetailsReportToolStripMenuItem.PerformClick()
                 Dim f = Forms.Customer_Details_Report
                 f.DGArea.Rows(GridColumn(f.DGArea, "AreaName").IndexOf("Status Area")).Cells(1).Value = True
                 f.DGStatus.Rows(0).Cells(0).Value = True

@@ -43,13 +43,13 @@ Public Class TransactionTests
                 Forms.Mainfrm.NewMonthsToolStripMenuItem.PerformClick()
                 Dim f = Forms.NewMonths
                 f.DTPCollMonth.Value = #4/10/2032#
-                Fire(f, "Button1_Click")
+                Fire(f, "cmdAddNewMonth_Click")
                 Assert.Equal(300, Value("select Subscription from CMonSubs where PartyUniqueId=?", party))
-                Fire(f, "Button1_Click")
+                Fire(f, "cmdAddNewMonth_Click")
                 Assert.Equal({"This month is already added"}, Messages)
                 Assert.Equal(1, Value("select count(*) from CMonSubs where PartyUniqueId=?", party))
                 Assert.Contains("04-2032", GridColumn(f.DG, "DCMON"))
-                Fire(f, "Button2_Click")
+                Fire(f, "cmdDeleteMonth_Click")
                 Assert.Equal(0, Value("select count(*) from CMonSubs where PartyUniqueId=?", party))
             End Sub)
     End Sub
@@ -81,7 +81,7 @@ Public Class TransactionTests
                 ' New Months sets the date that New puts in the picker to Now, time of day and all.
                 Forms.Mainfrm.NewMonthsToolStripMenuItem.PerformClick()
                 Forms.NewMonths.Close()
-                Forms.Mainfrm.ToolStripButton5.PerformClick()
+                Forms.Mainfrm.ExpensesToolStripButton.PerformClick()
                 Dim f = Forms.Expensesfrm
                 For Each amount As String In {"40", "60"}
                     Fire(f, "cmdNew_Click")
