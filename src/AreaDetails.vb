@@ -7,8 +7,8 @@ Friend Class AreaDetails
         Dim N As String
 
         N = MsgBox("Do you want to delete " & Me.txtAreaName.Text, MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
-        ' The OK button returns 1. Cancel leaves the area untouched.
-        If N = 1 Then
+        ' Cancel leaves the area untouched.
+        If N = MsgBoxResult.Ok Then
             ' Open throws on an open connection, and the connection string cannot be set while it
             ' is open, so the shared connection is closed first.
             If cn.State = ConnectionState.Open Then cn.Close()
@@ -148,15 +148,15 @@ Friend Class AreaDetails
     End Sub
 
     Private Sub txtAreaName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAreaName.KeyPress
-        ' Enter (13) moves focus on to the agent list, then on to Save.
-        If Asc(e.KeyChar) = 13 Then
+        ' Enter moves focus on to the agent list, then on to Save.
+        If Asc(e.KeyChar) = Keys.Enter Then
             cmbagent.Focus()
         End If
 
     End Sub
 
     Private Sub cmbagent_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbagent.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             cmdUpdate.Focus()
         End If
     End Sub

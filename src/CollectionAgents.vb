@@ -195,12 +195,12 @@ Public Class CollectionAgents
     End Sub
 
     ''' <summary>
-    ''' Enter (character 13) moves focus through the fields in a fixed order: name, sex, marital
+    ''' Enter moves focus through the fields in a fixed order: name, sex, marital
     ''' status, qualification, guardian, address lines, city, pincode, contact. Each field's text is
     ''' selected so typing replaces it.
     ''' </summary>
     Private Sub txtStaff_Name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStaff_Name.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtSex.Focus()
             txtSex.SelectionStart = 0
             txtSex.SelectionLength = Len(txtSex.Text)
@@ -213,7 +213,7 @@ Public Class CollectionAgents
     End Sub
 
     Private Sub txtSex_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSex.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtMaritialStatus.Focus()
             txtMaritialStatus.SelectionStart = 0
             txtMaritialStatus.SelectionLength = Len(txtMaritialStatus.Text)
@@ -224,14 +224,14 @@ Public Class CollectionAgents
 
     End Sub
     Private Sub txtMaritialStatus_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMaritialStatus.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtQualification.Focus()
             txtQualification.SelectionStart = 0
             txtQualification.SelectionLength = Len(txtQualification.Text)
         End If
     End Sub
     Private Sub txtQualification_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQualification.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtGuardianName.Focus()
             txtGuardianName.SelectionStart = 0
             txtGuardianName.SelectionLength = Len(txtGuardianName.Text)
@@ -242,7 +242,7 @@ Public Class CollectionAgents
     End Sub
 
     Private Sub txtGuardianName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtGuardianName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtAdd1.Focus()
             txtAdd1.SelectionStart = 0
             txtAdd1.SelectionLength = Len(txtAdd1.Text)
@@ -254,7 +254,7 @@ Public Class CollectionAgents
     End Sub
 
     Private Sub txtAdd1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAdd1.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtAdd2.Focus()
             txtAdd2.SelectionStart = 0
             txtAdd2.SelectionLength = Len(txtAdd2.Text)
@@ -266,7 +266,7 @@ Public Class CollectionAgents
     End Sub
 
     Private Sub txtAdd2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAdd2.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtCity.Focus()
             txtCity.SelectionStart = 0
             txtCity.SelectionLength = Len(txtCity.Text)
@@ -278,7 +278,7 @@ Public Class CollectionAgents
     End Sub
 
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtPincode.Focus()
             txtPincode.SelectionStart = 0
             txtPincode.SelectionLength = Len(txtPincode.Text)
@@ -290,7 +290,7 @@ Public Class CollectionAgents
     End Sub
 
     Private Sub txtPincode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPincode.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtContactNo.Focus()
             txtContactNo.SelectionStart = 0
             txtContactNo.SelectionLength = Len(txtContactNo.Text)
@@ -305,7 +305,7 @@ Public Class CollectionAgents
     ''' The last field hands focus to Save, so one more Enter presses it.
     ''' </summary>
     Private Sub txtContactNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtContactNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             cmdSave.Focus()
         End If
     End Sub

@@ -22,8 +22,8 @@ Public Class CustomerAreaTransferfrm
 
     Private Sub CustomerAreaTransferfrm_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        ' Enter (13) moves focus like Tab, and the key is then swallowed.
-        If KeyAscii = 13 Then
+        ' Enter moves focus like Tab, and the key is then swallowed.
+        If KeyAscii = Keys.Enter Then
             KeyAscii = 0
             SendKeys.Send("{tab}")
         End If
@@ -83,7 +83,7 @@ Public Class CustomerAreaTransferfrm
     End Sub
 
     Private Sub txtPartyName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPartyName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             txtMonthlyCharges.Focus()
             txtMonthlyCharges.SelectionStart = 0
             txtMonthlyCharges.SelectionLength = Len(txtMonthlyCharges.Text)

@@ -8,7 +8,7 @@ Public Class EditSubscriptionsfrm
     '************************************************
     Private Sub txtPartyNo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtPartyNo.KeyPress
         Dim KeyAscii As Short = CShort(Asc(eventArgs.KeyChar))
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             ' Val reads only the leading digits, so "12abc" looks up customer 12, while text that
             ' doesn't start with a digit gives 0 and is ignored.
             If Val(txtPartyNo.Text) > 0 Then

@@ -164,10 +164,8 @@ Friend Class Expensesfrm
     End Sub
 
     Private Sub txtbd_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtbd.KeyDown
-        Dim Keycode As Short = eventArgs.KeyCode
-        Dim ShiftKey As Short = eventArgs.KeyData \ &H10000
         ' Down arrow moves into the expense type list and selects its first entry.
-        If Keycode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             bdlist.Focus()
             bdlist.Visible = True : bdlist.SelectedIndex = 0
         End If

@@ -30,7 +30,7 @@ Friend Class MonthllyCollections
 
     Private Sub MonthllyCollections_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             ' Setting this to zero and marking the key handled keeps Enter from reaching the
             ' control.
             KeyAscii = 0
@@ -136,7 +136,7 @@ Friend Class MonthllyCollections
   
     Private Sub txtCollectedAmt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtCollectedAmt.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             KeyAscii = 0
             cmdUpdate.Focus()
         End If
@@ -149,7 +149,7 @@ Friend Class MonthllyCollections
 
     Private Sub txtPartyNo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtPartyNo.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
 
             ' Empty or non-numeric text gives 0 here, so no lookup runs.
             If Val(txtPartyNo.Text) > 0 Then

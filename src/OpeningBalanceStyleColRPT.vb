@@ -328,10 +328,10 @@ Public Class OpeningBalanceStyleColRPT
     Private Sub OpeningBalanceStyleColRPT_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         ' Enter moves focus to the next control, and Escape closes the form.
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             KeyAscii = 0
             System.Windows.Forms.SendKeys.Send("{tab}")
-        ElseIf KeyAscii = 27 Then
+        ElseIf KeyAscii = Keys.Escape Then
 
             Me.Close()
 
