@@ -84,8 +84,7 @@ Public Class AreawiseCollection
             Dim dtr As OleDbDataReader = cmd.ExecuteReader
 
             While dtr.Read()
-                Dim cmdins As New OleDbCommand
-                cmdins = New OleDbCommand("insert into tblrep(PartyUniqueid,PartyId,AreaNo,PartyName,Balance) values (" & _
+                Dim cmdins As New OleDbCommand("insert into tblrep(PartyUniqueid,PartyId,AreaNo,PartyName,Balance) values (" & _
                                            dtr.Item("PUId") & "," & _
                                            dtr.Item("pid") & "," & _
                                            dtr.Item("AreaNo") & ",?," & _
@@ -200,7 +199,7 @@ Public Class AreawiseCollection
             Dim i As Double
             i = 1
             Dim j As Double
-            Dim r, a, k As Integer
+            Dim r As Integer
             j = 0
             ' Each page holds 95 rows, with j running from 0 to 94. The loop also stops when
             ' RowIndex passes the last row of dtRepMain, so the final page may be shorter.
@@ -210,8 +209,7 @@ Public Class AreawiseCollection
                     ' The left-hand block takes rows with i from 1 to 48, at 20-unit steps. For
                     ' example, i=1 gives y=120 and i=48 gives y=1060.
                     r = 100 + (i * 20)
-                    a = 100 + (i * 20)
-                    args.Graphics.DrawLine(Pens.Gray, 70, r, 410, a)
+                    args.Graphics.DrawLine(Pens.Gray, 70, r, 410, r)
                     ' A null PartyUniqueId marks an area header row added by PrepareList. Those
                     ' rows print the "AreaNo-AreaName" text underlined instead of party columns.
                     If Not IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) Then
@@ -235,13 +233,11 @@ Public Class AreawiseCollection
                         Brushes.Black, 150, 100 + (i * 20) - 1)
                     End If
                     If Not IsDBNull(dtRepMain.Rows(RowIndex).Item("Balance")) Then
-                        Dim mp As String
-                        mp = dtRepMain.Rows(RowIndex).Item("Balance")
                         Dim v As String
                         ' PadLeft pads on the left to four characters and keeps a longer text whole.
                         ' For example, "250" becomes " 250" and "12345" stays "12345". Courier New
                         ' keeps the digits aligned.
-                        v = mp.PadLeft(4)
+                        v = CStr(dtRepMain.Rows(RowIndex).Item("Balance")).PadLeft(4)
                         args.Graphics.DrawString(v, _
                         New Font("Courier New", 10, FontStyle.Bold), _
                         Brushes.Black, 285, 100 + (i * 20))
@@ -250,10 +246,9 @@ Public Class AreawiseCollection
                 Else
                     ' Rows with i from 49 to 95 go in the right-hand block. For example, i=95
                     ' gives y = 100 + 48*20 = 1060, just above the frame bottom at 1075.
-                    k = 100 + ((i - 47) * 20)
                     r = 100 + ((i - 47) * 20)
 
-                    args.Graphics.DrawLine(Pens.Gray, 415, k, 760, r)
+                    args.Graphics.DrawLine(Pens.Gray, 415, r, 760, r)
                     If Not IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), _
                          New Font("Tahoma", 10, FontStyle.Regular), _
@@ -273,10 +268,8 @@ Public Class AreawiseCollection
                         Brushes.Black, 500, 100 + ((i - 47) * 20))
                     End If
                     If Not IsDBNull(dtRepMain.Rows(RowIndex).Item("Balance")) Then
-                        Dim mp As String
-                        mp = dtRepMain.Rows(RowIndex).Item("Balance")
                         Dim v As String
-                        v = mp.PadLeft(4)
+                        v = CStr(dtRepMain.Rows(RowIndex).Item("Balance")).PadLeft(4)
                         args.Graphics.DrawString(v, _
                        New Font("Courier New", 10, FontStyle.Bold), _
                         Brushes.Black, 630, 100 + ((i - 47) * 20))
@@ -348,17 +341,15 @@ Public Class AreawiseCollection
 
 
     Private Sub DG_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellClick
-        Dim index As Integer
-        index = e.RowIndex
         ' A click on the column header gives RowIndex -1.
-        If index < 0 Then
+        If e.RowIndex < 0 Then
             Exit Sub
         End If
 
         ' The hidden txtAreaId carries the code used by PrepareList. txtAreaName shows the area
         ' name printed in the page header.
-        txtAreaId.Text = DG.Item("AreaCode", index).Value
-        txtAreaName.Text = DG.Item("AreaName", index).Value
+        txtAreaId.Text = DG.Item("AreaCode", e.RowIndex).Value
+        txtAreaName.Text = DG.Item("AreaName", e.RowIndex).Value
 
     End Sub
 End Class

@@ -130,7 +130,6 @@ Public Class CollectionAgents
         IsNew = True
         cmdAddNew.Enabled = False
         cmdSave.Enabled = True
-        cmdSave.Enabled = True
         txtStaff_Name.Text = Nothing
         txtSex.Text = Nothing
         txtGuardianName.Text = Nothing

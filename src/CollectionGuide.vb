@@ -71,7 +71,6 @@ Public Class CollectionGuide
             cmd = New OleDbCommand("select PUId,Pid,AreaNo,PartyName,Balance from CLP where Balance>= " & Val(txtfrom.Text) & " and balance<=" & Val(txtto.Text) & " and AreaNo=" & Dtsource.Rows(i - 1).Item("AreaNo") & " order by PId", cn)
             CustSource2 = cmd.ExecuteReader()
             While CustSource2.Read
-                cust5 = New OleDb.OleDbCommand
                 cust5 = New OleDb.OleDbCommand("insert into tblrep(PartyUniqueid,PartyId,AreaNo,PartyName,Balance) values (" & CustSource2.Item("PUId") & "," & CustSource2.Item("pid") & "," & CustSource2.Item("AreaNo") & ",?," & CustSource2.Item("Balance") & ")", cn)
                 cust5.Parameters.AddWithValue("@PartyName", "" & CustSource2.Item("PartyName"))
                 cust5.ExecuteNonQuery()
@@ -129,9 +128,8 @@ Public Class CollectionGuide
         args.Graphics.DrawLine(Pens.Gray, 415, 1075, 760, 1075)
         If dtRepMain.Rows.Count > 0 Then
             Dim x As Double = 1
-            Dim Upper1, Upper2 As Integer
+            Dim Upper1 As Integer
             Dim Lower As Double = 0
-            Lower = 0
             ' Lower runs from 0 to 94, so a page holds at most 95 rows, and the loop also stops
             ' when the rows run out. RowIndex is not reset here, so the next page continues where
             ' this one ended.
@@ -140,8 +138,7 @@ Public Class CollectionGuide
                 ' 120 to 1060, just above the bottom line at 1075.
                 If x <= 48 Then
                     Upper1 = 100 + (x) * 20
-                    Upper2 = 100 + (x) * 20
-                    args.Graphics.DrawLine(Pens.Gray, 70, Upper1, 410, Upper2)
+                    args.Graphics.DrawLine(Pens.Gray, 70, Upper1, 410, Upper1)
                     ' A Null PartyUniqueId marks an area header, which is drawn underlined in the
                     ' name column.
                     If IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) = False Then
@@ -157,13 +154,11 @@ Public Class CollectionGuide
                     End If
 
                     If IsDBNull(dtRepMain.Rows(RowIndex).Item("Balance")) = False Then
-                        Dim str As String
                         Dim rstr As String
-                        str = CStr(dtRepMain.Rows(RowIndex).Item("Balance"))
                         ' PadLeft pads the balance on the left to four characters and keeps a longer
                         ' one whole. With fixed-width Courier New this lines the values up on the
                         ' right, e.g. "800" becomes " 800".
-                        rstr = str.PadLeft(4)
+                        rstr = CStr(dtRepMain.Rows(RowIndex).Item("Balance")).PadLeft(4)
                         args.Graphics.DrawString(rstr, New Font("Courier New", 10, FontStyle.Bold), Brushes.Black, 285, 100 + (x) * 20)
                     End If
                     RowIndex += 1
@@ -171,8 +166,7 @@ Public Class CollectionGuide
                     ' Values of x from 49 to 95 fill the right column. Subtracting 47 puts x = 49
                     ' at y = 140 and x = 95 at 1060, so this column holds 47 rows.
                     Upper1 = 100 + (x - 47) * 20
-                    Upper2 = 100 + (x - 47) * 20
-                    args.Graphics.DrawLine(Pens.Gray, 415, Upper1, 760, Upper2)
+                    args.Graphics.DrawLine(Pens.Gray, 415, Upper1, 760, Upper1)
                     If IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) = False Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), New Font("Tahoma", 10, FontStyle.Regular), Brushes.Black, 420, 100 + (x - 47) * 20)
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyId"), New Font("Tahoma", 10, FontStyle.Regular), Brushes.Black, 460, 100 + (x - 47) * 20)
@@ -184,10 +178,8 @@ Public Class CollectionGuide
                     End If
 
                     If IsDBNull(dtRepMain.Rows(RowIndex).Item("Balance")) = False Then
-                        Dim str As String
                         Dim rstr As String
-                        str = CStr(dtRepMain.Rows(RowIndex).Item("Balance"))
-                        rstr = str.PadLeft(4)
+                        rstr = CStr(dtRepMain.Rows(RowIndex).Item("Balance")).PadLeft(4)
                         args.Graphics.DrawString(rstr, New Font("Courier New", 10, FontStyle.Bold), Brushes.Black, 630, 100 + (x - 47) * 20)
 
                     End If

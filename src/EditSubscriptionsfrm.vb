@@ -7,7 +7,7 @@ Public Class EditSubscriptionsfrm
     '----------Private Event Handlers---------------
     '************************************************
     Private Sub txtPartyNo_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtPartyNo.KeyPress
-        Dim KeyAscii As Short = CShort(Asc(eventArgs.KeyChar))
+        Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         If KeyAscii = Keys.Enter Then
             ' Val reads only the leading digits, so "12abc" looks up customer 12, while text that
             ' doesn't start with a digit gives 0 and is ignored.
@@ -28,7 +28,7 @@ Public Class EditSubscriptionsfrm
                 '-- When the customer is found the name and balance will be shown
 
                 If rr.Read() Then
-                    txtPartyName.Text = CStr(rr("PartyName"))
+                    txtPartyName.Text = rr("PartyName")
                     txtBalance.Text = rr("Balance").ToString
                     '-----Now Show the currently added subscriptions
                     ShowAddedSubsInfo()
@@ -80,12 +80,11 @@ Public Class EditSubscriptionsfrm
  
     Private Sub cmdRemoveSubs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemoveSubs.Click
         Try
-            Dim choice As String
+            Dim choice As MsgBoxResult
             ' With an empty grid CurrentRow is Nothing, and the resulting exception is shown by
             ' the Catch below.
-            choice = CStr((MsgBox("Sure to delete," & txtPartyName.Text & "'s " & DG.Item("CMonth", DG.CurrentRow.Index).Value & " Month Subs?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)))
-            ' The answer is carried as text, so Yes arrives here as "6".
-            If CDbl(choice) = MsgBoxResult.Yes Then
+            choice = MsgBox("Sure to delete," & txtPartyName.Text & "'s " & DG.Item("CMonth", DG.CurrentRow.Index).Value & " Month Subs?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+            If choice = MsgBoxResult.Yes Then
                 Dim iRow As Integer
 
                 ReOpenCon(cn)

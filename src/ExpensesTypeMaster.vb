@@ -86,7 +86,7 @@ Friend Class ExpensesTypeMaster
 	Private Sub lstExp_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstExp.SelectedIndexChanged
 		txtExp.Text = lstExp.Text
 		cmdAddE.Text = "Update"
-		currow = CShort(lstExp.SelectedIndex)
+		currow = lstExp.SelectedIndex
 		cmdCancelExp.Enabled = True
 		
 	End Sub

@@ -110,7 +110,6 @@ Public Class Mainfrm
     Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
         Try
             cn.Close()
-            cn = Nothing
             cn = New OleDb.OleDbConnection
             CD.Title = " Select Your Backup File"
             CD.InitialDirectory = My.Application.Info.DirectoryPath
@@ -129,7 +128,7 @@ Public Class Mainfrm
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-            Dim abc = InputBox("asdf", "sdf", cmd.CommandText)
+            InputBox("asdf", "sdf", cmd.CommandText)
         End Try
 
     End Sub

@@ -154,10 +154,9 @@ Friend Class MonthllyCollections
             ' Empty or non-numeric text gives 0 here, so no lookup runs.
             If Val(txtPartyNo.Text) > 0 Then
                 Dim dtrCustomer As OleDb.OleDbDataReader
-                Dim Sql As String = String.Empty
                 ' Balance is the opening balance plus all subscriptions minus all collections,
                 ' e.g. 100 + 300 - 250 = 150.
-                Sql = "select a.PartyUniqueId,a.AreaNo,a.PartyId,a.PartyName,a.OpeningBalance+(select IIf(Count(*)=0,0,Sum(Subscription)) "
+                Dim Sql As String = "select a.PartyUniqueId,a.AreaNo,a.PartyId,a.PartyName,a.OpeningBalance+(select IIf(Count(*)=0,0,Sum(Subscription)) "
                 Sql &= " from CMonSubs where PartyUniqueid=a.partyUniqueId)-(select IIf(Count(*)=0,0,Sum(ColAmount)) from CMCollection where PartyUniqueid=a.partyUniqueId) as Balance"
                 Sql &= " from PartyDetails a where a.PartyUniqueId=@PartyUniqueId"
                 ReOpenCon(cn)
@@ -166,7 +165,7 @@ Friend Class MonthllyCollections
                 dtrCustomer = cmd.ExecuteReader
                 If dtrCustomer.Read Then
                     txtPartyName.Text = dtrCustomer.Item("PartyName")
-                    txtBalance.Text = (dtrCustomer.Item("Balance")).ToString
+                    txtBalance.Text = dtrCustomer.Item("Balance").ToString
                     txtCollectedAmt.Text = ""
                     ShowpaymentInfo()
 

@@ -5,7 +5,6 @@ Imports System.Data.OleDb
 
 Friend Class NewMonths
 	Inherits System.Windows.Forms.Form
-    Dim IsDispPL As Boolean
     Dim IsNew As Boolean
     Dim mg As String
 	Private Sub NewMonths_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
@@ -45,12 +44,12 @@ Friend Class NewMonths
         dt.Load(dr)
         PB.Minimum = 1
         PB.Maximum = dt.Rows.Count
-        Dim cmdT As New OleDbCommand
+        Dim cmdT As OleDbCommand
         For i As Integer = 0 To dt.Rows.Count - 1
             Me.Cursor = Cursors.WaitCursor
 
             cmdT = New OleDbCommand("INSERT INTO CMonSubs (PartyUniqueId,ColMonth,Subscription)  values(@PartyUniqueId,@ColMonth,@Subscription)", cn)
-            PMSubs = ComputeSubs(CDate(Format(CurMonth, "dd-MMM-yyyy")), CInt(dt.Rows(i)("PartyUniqueId")), CInt(dt.Rows(i)("MonthlyCharges")))
+            PMSubs = ComputeSubs(CurMonth, dt.Rows(i)("PartyUniqueId"), dt.Rows(i)("MonthlyCharges"))
             With cmdT.Parameters
                 .AddWithValue("PartyUniqueId", dt.Rows(i)("PartyUniqueId"))
                 ' This stores the picked day, not the 1st. The check above and the delete below
@@ -82,16 +81,14 @@ Friend Class NewMonths
     ''' connected 15 of 30 days, gives 300 * 15 / 30 = 150.
     ''' </summary>
     Public Function ComputeSubs(ByVal CurMonth As Date, ByVal CUID As Integer, ByVal PMSubs As Integer) As Double
-        Dim EndDate As Date, SubsCol As Double, CurrentDate As Date, TotDays As Integer, Curnew As Double, I As Date
+        Dim EndDate As Date, SubsCol As Double, TotDays As Integer, I As Date
         SubsCol = 0
-        CurrentDate = CurMonth
-        Curnew = PMSubs
 
-        I = DateSerial(Year(CurrentDate), Month(CurrentDate), 1)
+        I = DateSerial(Year(CurMonth), Month(CurMonth), 1)
 
         ' Day 0 of the next month is the last day of this month, so a 30-day month gives TotDays =
         ' 30.
-        EndDate = DateSerial(Year(CurrentDate), Month(CurrentDate) + 1, 0)
+        EndDate = DateSerial(Year(CurMonth), Month(CurMonth) + 1, 0)
 
         TotDays = 1 + DateDiff(DateInterval.Day, I, EndDate)
 
@@ -100,7 +97,6 @@ Friend Class NewMonths
         ' If the first connection falls after the 1st, days before it are never counted. A
         ' customer with no connection yet gives Null, and no day of the month counts.
         If Not IsDBNull(cmd.ExecuteScalar) AndAlso cmd.ExecuteScalar > I Then
-            cmd = New OleDbCommand("select min(ConDate) from tblCabCon where PartyUniqueid=" & CUID, cn)
             I = cmd.ExecuteScalar
         End If
         Dim CurState As String
@@ -126,7 +122,7 @@ Friend Class NewMonths
         End While
         ' With no counted days, SubsCol stays 0.
         If (AvgCon + iDisc) > 0 Then
-            SubsCol = Curnew * AvgCon / TotDays
+            SubsCol = PMSubs * AvgCon / TotDays
         End If
         Return Math.Round(SubsCol, 0)
 
@@ -135,8 +131,6 @@ Friend Class NewMonths
         If e.RowIndex < 0 Then Exit Sub
         ' A row click sets the picker to that month, so Add and Delete then act on it.
         DTPCollMonth.Value = DG("DCMON", e.RowIndex).Value
-        IsDispPL = True
-        IsDispPL = False
     End Sub
     Private Sub DG_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellContentClick
 

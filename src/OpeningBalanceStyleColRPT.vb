@@ -65,9 +65,6 @@ Public Class OpeningBalanceStyleColRPT
         cmd = New OleDb.OleDbCommand(strSql, cn)
         cmd.ExecuteNonQuery()
 
-        Dim tempcount As Short
-        tempcount = 44
-
         ' iCount is Short, so more than 32,767 areas would overflow it.
         For iCount = 1 To dtUpto.Rows.Count
             ReOpenCon(cn)
@@ -230,9 +227,8 @@ Public Class OpeningBalanceStyleColRPT
                 ' column holds 47 rows and starts one row lower.
                 If i <= 48 Then
                     Dim k1 As Integer = 100 + (i * 20)
-                    Dim k2 As Integer = 100 + (i * 20)
 
-                    args.Graphics.DrawLine(Pens.Gray, 70, k1, 410, k2)
+                    args.Graphics.DrawLine(Pens.Gray, 70, k1, 410, k1)
 
                     If Not (IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"))) Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), New System.Drawing.Font("Tahoma", 10, FontStyle.Regular), _
@@ -270,9 +266,8 @@ Public Class OpeningBalanceStyleColRPT
 
                 Else
                     Dim k1 As Integer = 100 + ((i - 47) * 20)
-                    Dim k2 As Integer = 100 + ((i - 47) * 20)
 
-                    args.Graphics.DrawLine(Pens.Gray, 415, k1, 760, k2)
+                    args.Graphics.DrawLine(Pens.Gray, 415, k1, 760, k1)
                     If Not (IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"))) Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), New System.Drawing.Font("Tahoma", 10, FontStyle.Regular), _
                                                               System.Drawing.Brushes.Black, 420, 100 + (i - 47) * 20)

@@ -31,9 +31,9 @@ Friend Class cashBookfrm
     Private Sub WriteCash()
         Dim dt As Date
         Dim i As Double
-        Dim D, CountS As Short
+        Dim CountS As Short
         Dim NoOfDays As Double
-        Dim OpeningDebit, OpeningCredit, ClosingDebit, ClosingCredit As Double
+        Dim ClosingDebit, ClosingCredit As Double
         ' The day count is inclusive, so 1st to 3rd gives 3 days. A To before From gives a count
         ' below 1, which is refused with a message.
         NoOfDays = DateDiff(DateInterval.Day, DTPFrom.Value, DTPTo.Value) + 1
