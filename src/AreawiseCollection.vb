@@ -12,7 +12,7 @@ Public Class AreawiseCollection
 
         ReOpenCon(cn)
         Dim strqrystring As String
-        Dim dtrSip As OleDbDataReader
+        Dim dtrRep As OleDbDataReader
         Dim dtRep As DataTable
         Dim intIrow As Short
 
@@ -64,9 +64,9 @@ Public Class AreawiseCollection
         ' Only areas with at least one positive balance get a header row. CLP holds just the
         ' chosen area, so this yields at most one row.
         cmd = New OleDbCommand("select Distinct(AreaName),AreaNo from CLP  where Balance>0 order by  AreaNo", cn)
-        dtrSip = cmd.ExecuteReader
+        dtrRep = cmd.ExecuteReader
         dtRep = New DataTable
-        dtRep.Load(dtrSip)
+        dtRep.Load(dtrRep)
 
         For intIrow = 1 To dtRep.Rows.Count
             cmd.Connection = cn
@@ -98,9 +98,9 @@ Public Class AreawiseCollection
 
         cmd = New OleDbCommand("select PartyUniqueId,PartyId,PartyName,Balance,Paid,Paidon,AreaNo" & _
         " from  tblrep order by coumlid", cn)
-        dtrSip = cmd.ExecuteReader
+        dtrRep = cmd.ExecuteReader
         dtRepMain = New DataTable
-        dtRepMain.Load(dtrSip)
+        dtRepMain.Load(dtrRep)
         ' PrintPageHandler advances these and resets them after the last page, so a print from the
         ' preview starts again from the first row.
         PN = 1
@@ -199,7 +199,7 @@ Public Class AreawiseCollection
             Dim i As Double
             i = 1
             Dim j As Double
-            Dim r As Integer
+            Dim RowY As Integer
             j = 0
             ' Each page holds 95 rows, with j running from 0 to 94. The loop also stops when
             ' RowIndex passes the last row of dtRepMain, so the final page may be shorter.
@@ -208,8 +208,8 @@ Public Class AreawiseCollection
 
                     ' The left-hand block takes rows with i from 1 to 48, at 20-unit steps. For
                     ' example, i=1 gives y=120 and i=48 gives y=1060.
-                    r = 100 + (i * 20)
-                    args.Graphics.DrawLine(Pens.Gray, 70, r, 410, r)
+                    RowY = 100 + (i * 20)
+                    args.Graphics.DrawLine(Pens.Gray, 70, RowY, 410, RowY)
                     ' A null PartyUniqueId marks an area header row added by PrepareList. Those
                     ' rows print the "AreaNo-AreaName" text underlined instead of party columns.
                     If Not IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) Then
@@ -246,9 +246,9 @@ Public Class AreawiseCollection
                 Else
                     ' Rows with i from 49 to 95 go in the right-hand block. For example, i=95
                     ' gives y = 100 + 48*20 = 1060, just above the frame bottom at 1075.
-                    r = 100 + ((i - 47) * 20)
+                    RowY = 100 + ((i - 47) * 20)
 
-                    args.Graphics.DrawLine(Pens.Gray, 415, r, 760, r)
+                    args.Graphics.DrawLine(Pens.Gray, 415, RowY, 760, RowY)
                     If Not IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), _
                          New Font("Tahoma", 10, FontStyle.Regular), _
@@ -313,9 +313,9 @@ Public Class AreawiseCollection
         cn.ConnectionString = constr
         cn.Open()
         cmd = New OleDbCommand("select AreaCode, AreaName  from AreaDetails order by AreaCode", cn)
-        Dim drSip As OleDbDataReader = cmd.ExecuteReader
+        Dim drArea As OleDbDataReader = cmd.ExecuteReader
         Dim dtArea As New DataTable
-        dtArea.Load(drSip)
+        dtArea.Load(drArea)
         DG.DataSource = dtArea
         ' AreaCode stays in the grid, though hidden, because DG_CellClick reads it.
         DG.Columns("AreaCode").Visible = False

@@ -15,7 +15,7 @@ Public Class CollectionGuide
     ''' </summary>
     Private Sub PrepareList()
         ReOpenCon(cn)
-        Dim CustSource As System.Data.OleDb.OleDbDataReader
+        Dim drRep As System.Data.OleDb.OleDbDataReader
         Dim strsql As String
         strsql = "drop table CLP;"
         cmd = New OleDbCommand(strsql, cn)
@@ -45,18 +45,18 @@ Public Class CollectionGuide
              & "  PaidOn1  Number ); "
         cmd = New OleDbCommand(strsql, cn)
         cmd.ExecuteNonQuery()
-        Dim CustSource2 As System.Data.OleDb.OleDbDataReader
+        Dim drCust As System.Data.OleDb.OleDbDataReader
         ReOpenCon(cn)
         ' Areas are chosen by Balance>0, not by the entered range, so an area whose balances all
         ' fall outside the range still gets a header with no customers under it.
         cmd = New OleDbCommand("select Distinct(AreaName),AreaNo from CLP  where Balance>0 order by  AreaNo", cn)
-        Dim CustSource1 As System.Data.OleDb.OleDbDataReader = cmd.ExecuteReader
-        Dim Dtsource As New DataTable
-        Dtsource.Load(CustSource1)
+        Dim drArea As System.Data.OleDb.OleDbDataReader = cmd.ExecuteReader
+        Dim dtArea As New DataTable
+        dtArea.Load(drArea)
         Dim i As Short
         ' The loop counts from 1, hence Rows(i - 1).
-        For i = 1 To Dtsource.Rows.Count
-            Dim cust5 As OleDb.OleDbCommand
+        For i = 1 To dtArea.Rows.Count
+            Dim cmdIns As OleDb.OleDbCommand
             ReOpenCon(cn)
             With cmd
                 .Connection = cn
@@ -64,23 +64,23 @@ Public Class CollectionGuide
                 ' AreaName. Its PartyUniqueId and Balance stay Null, which the page handler uses
                 ' to tell headers from customers.
                 .CommandText = "Insert into tblrep (PartyName) values (?)"
-                .Parameters.AddWithValue("@PartyName", Dtsource.Rows(i - 1).Item("AreaNo") & "-" & Dtsource.Rows(i - 1).Item("AreaName"))
+                .Parameters.AddWithValue("@PartyName", dtArea.Rows(i - 1).Item("AreaNo") & "-" & dtArea.Rows(i - 1).Item("AreaName"))
                 .ExecuteNonQuery()
             End With
             ' Val yields 0 for text that is not a number, so an unreadable bound becomes 0.
-            cmd = New OleDbCommand("select PUId,Pid,AreaNo,PartyName,Balance from CLP where Balance>= " & Val(txtfrom.Text) & " and balance<=" & Val(txtto.Text) & " and AreaNo=" & Dtsource.Rows(i - 1).Item("AreaNo") & " order by PId", cn)
-            CustSource2 = cmd.ExecuteReader()
-            While CustSource2.Read
-                cust5 = New OleDb.OleDbCommand("insert into tblrep(PartyUniqueid,PartyId,AreaNo,PartyName,Balance) values (" & CustSource2.Item("PUId") & "," & CustSource2.Item("pid") & "," & CustSource2.Item("AreaNo") & ",?," & CustSource2.Item("Balance") & ")", cn)
-                cust5.Parameters.AddWithValue("@PartyName", "" & CustSource2.Item("PartyName"))
-                cust5.ExecuteNonQuery()
+            cmd = New OleDbCommand("select PUId,Pid,AreaNo,PartyName,Balance from CLP where Balance>= " & Val(txtfrom.Text) & " and balance<=" & Val(txtto.Text) & " and AreaNo=" & dtArea.Rows(i - 1).Item("AreaNo") & " order by PId", cn)
+            drCust = cmd.ExecuteReader()
+            While drCust.Read
+                cmdIns = New OleDb.OleDbCommand("insert into tblrep(PartyUniqueid,PartyId,AreaNo,PartyName,Balance) values (" & drCust.Item("PUId") & "," & drCust.Item("pid") & "," & drCust.Item("AreaNo") & ",?," & drCust.Item("Balance") & ")", cn)
+                cmdIns.Parameters.AddWithValue("@PartyName", "" & drCust.Item("PartyName"))
+                cmdIns.ExecuteNonQuery()
             End While
         Next
         ' Reading back by coumlid restores the header-then-customers insert order.
         cmd = New OleDbCommand("select PartyUniqueId,PartyId,PartyName,Balance,Paid,Paidon,AreaNo from  tblrep order by coumlid", cn)
-        CustSource = cmd.ExecuteReader
+        drRep = cmd.ExecuteReader
         dtRepMain = New DataTable
-        dtRepMain.Load(CustSource)
+        dtRepMain.Load(drRep)
         PN = 1
         RowIndex = 0
     End Sub
@@ -128,17 +128,17 @@ Public Class CollectionGuide
         args.Graphics.DrawLine(Pens.Gray, 415, 1075, 760, 1075)
         If dtRepMain.Rows.Count > 0 Then
             Dim x As Double = 1
-            Dim Upper1 As Integer
-            Dim Lower As Double = 0
-            ' Lower runs from 0 to 94, so a page holds at most 95 rows, and the loop also stops
-            ' when the rows run out. RowIndex is not reset here, so the next page continues where
-            ' this one ended.
-            While Lower <= 94 And dtRepMain.Rows.Count - 1 >= RowIndex
+            Dim RowY As Integer
+            Dim RowsOnPage As Double = 0
+            ' RowsOnPage runs from 0 to 94, so a page holds at most 95 rows, and the loop also
+            ' stops when the rows run out. RowIndex is not reset here, so the next page continues
+            ' where this one ended.
+            While RowsOnPage <= 94 And dtRepMain.Rows.Count - 1 >= RowIndex
                 ' Values of x from 1 to 48 fill the left column at y = 100 + x*20, that is from
                 ' 120 to 1060, just above the bottom line at 1075.
                 If x <= 48 Then
-                    Upper1 = 100 + (x) * 20
-                    args.Graphics.DrawLine(Pens.Gray, 70, Upper1, 410, Upper1)
+                    RowY = 100 + (x) * 20
+                    args.Graphics.DrawLine(Pens.Gray, 70, RowY, 410, RowY)
                     ' A Null PartyUniqueId marks an area header, which is drawn underlined in the
                     ' name column.
                     If IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) = False Then
@@ -165,8 +165,8 @@ Public Class CollectionGuide
                 Else
                     ' Values of x from 49 to 95 fill the right column. Subtracting 47 puts x = 49
                     ' at y = 140 and x = 95 at 1060, so this column holds 47 rows.
-                    Upper1 = 100 + (x - 47) * 20
-                    args.Graphics.DrawLine(Pens.Gray, 415, Upper1, 760, Upper1)
+                    RowY = 100 + (x - 47) * 20
+                    args.Graphics.DrawLine(Pens.Gray, 415, RowY, 760, RowY)
                     If IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId")) = False Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), New Font("Tahoma", 10, FontStyle.Regular), Brushes.Black, 420, 100 + (x - 47) * 20)
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyId"), New Font("Tahoma", 10, FontStyle.Regular), Brushes.Black, 460, 100 + (x - 47) * 20)
@@ -186,7 +186,7 @@ Public Class CollectionGuide
                     RowIndex += 1
                 End If
                 x += 1
-                Lower += 1
+                RowsOnPage += 1
             End While
         End If
         ' PN advances only when another page follows, so each page header shows its own number.
@@ -205,13 +205,13 @@ Public Class CollectionGuide
         End If
         cn.ConnectionString = constr
         cn.Open()
-        Dim CustSource As System.Data.OleDb.OleDbDataReader
+        Dim drStaff As System.Data.OleDb.OleDbDataReader
         cmd = New OleDbCommand("select Staff_id, Staff_Name from Staff_Details where isActive=True order by Staff_Name ", cn)
-        CustSource = cmd.ExecuteReader()
-        Dim Dtsource As New DataTable
-        Dtsource.Load(CustSource)
+        drStaff = cmd.ExecuteReader()
+        Dim dtStaff As New DataTable
+        dtStaff.Load(drStaff)
         ' The Staff_id value member is what PrepareList matches against AreaDetails.Staff_Id.
-        cmbagent.DataSource = Dtsource
+        cmbagent.DataSource = dtStaff
         cmbagent.ValueMember = "Staff_id"
         cmbagent.DisplayMember = "Staff_Name"
     End Sub

@@ -32,11 +32,11 @@ Public Class CustomerAreaTransferfrm
             eventArgs.Handled = True
         End If
     End Sub
-    Private Sub DisplayRec(ByVal PartyUniquId As Double)
+    Private Sub DisplayRec(ByVal PartyUniqueId As Double)
         If cn.State = ConnectionState.Open Then cn.Close()
         cn.ConnectionString = constr
         cn.Open()
-        cmd = New OleDbCommand("select * from PartyDetails where PartyUniqueId=" & PartyUniquId, cn)
+        cmd = New OleDbCommand("select * from PartyDetails where PartyUniqueId=" & PartyUniqueId, cn)
         Dim dr As OleDbDataReader
         dr = cmd.ExecuteReader
         ' If no row matches, Read returns False and the field reads below throw.

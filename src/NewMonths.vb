@@ -81,48 +81,48 @@ Friend Class NewMonths
     ''' connected 15 of 30 days, gives 300 * 15 / 30 = 150.
     ''' </summary>
     Public Function ComputeSubs(ByVal CurMonth As Date, ByVal CUID As Integer, ByVal PMSubs As Integer) As Double
-        Dim EndDate As Date, SubsCol As Double, TotDays As Integer, I As Date
+        Dim EndDate As Date, SubsCol As Double, TotDays As Integer, CurDay As Date
         SubsCol = 0
 
-        I = DateSerial(Year(CurMonth), Month(CurMonth), 1)
+        CurDay = DateSerial(Year(CurMonth), Month(CurMonth), 1)
 
         ' Day 0 of the next month is the last day of this month, so a 30-day month gives TotDays =
         ' 30.
         EndDate = DateSerial(Year(CurMonth), Month(CurMonth) + 1, 0)
 
-        TotDays = 1 + DateDiff(DateInterval.Day, I, EndDate)
+        TotDays = 1 + DateDiff(DateInterval.Day, CurDay, EndDate)
 
         cmd = New OleDbCommand("select min(ConDate) from tblCabCon where PartyUniqueid=" & CUID, cn)
         ReOpenCon(cn)
         ' If the first connection falls after the 1st, days before it are never counted. A
         ' customer with no connection yet gives Null, and no day of the month counts.
-        If Not IsDBNull(cmd.ExecuteScalar) AndAlso cmd.ExecuteScalar > I Then
-            I = cmd.ExecuteScalar
+        If Not IsDBNull(cmd.ExecuteScalar) AndAlso cmd.ExecuteScalar > CurDay Then
+            CurDay = cmd.ExecuteScalar
         End If
         Dim CurState As String
-        Dim iDisc As Integer = 0
-        Dim AvgCon As Integer = 0
+        Dim DiscDays As Integer = 0
+        Dim ConDays As Integer = 0
 
-        While I <= EndDate
+        While CurDay <= EndDate
             ' On each day, the newest record (highest connectionid) dated on or before it decides
             ' the state. Access reads # dates month-first, and Replace turns a '-' date separator
             ' into '/'.
-            cmd = New OleDbCommand("select Top 1 ConType from tblCabCon where PartyUniqueid=" & CUID & " and ConDate<=#" & Replace(Format(I, "MM/dd/yyyy"), "-", "/") & "# order by connectionid desc", cn)
+            cmd = New OleDbCommand("select Top 1 ConType from tblCabCon where PartyUniqueid=" & CUID & " and ConDate<=#" & Replace(Format(CurDay, "MM/dd/yyyy"), "-", "/") & "# order by connectionid desc", cn)
             CurState = cmd.ExecuteScalar
             If CurState = "DisConnected" Then
-                iDisc = iDisc + 1
+                DiscDays = DiscDays + 1
             ElseIf CurState = " " Then
-                iDisc = iDisc + 1
+                DiscDays = DiscDays + 1
             ElseIf CurState = "New" Then
-                AvgCon = AvgCon + 1
+                ConDays = ConDays + 1
             ElseIf CurState = "Reconnect" Then
-                AvgCon = AvgCon + 1
+                ConDays = ConDays + 1
             End If
-            I = DateAdd(DateInterval.Day, 1, I)
+            CurDay = DateAdd(DateInterval.Day, 1, CurDay)
         End While
         ' With no counted days, SubsCol stays 0.
-        If (AvgCon + iDisc) > 0 Then
-            SubsCol = PMSubs * AvgCon / TotDays
+        If (ConDays + DiscDays) > 0 Then
+            SubsCol = PMSubs * ConDays / TotDays
         End If
         Return Math.Round(SubsCol, 0)
 

@@ -26,7 +26,6 @@ Public Class OpeningBalanceStyleColRPT
 
         End With
 
-        Dim dtUpto As New DataTable
         Dim dtArea As New DataTable
         Dim ReOrg As Boolean
         ReOrg = False
@@ -45,7 +44,7 @@ Public Class OpeningBalanceStyleColRPT
 
         Dim drArea As OleDb.OleDbDataReader = cmd.ExecuteReader()
 
-        dtUpto.Load(drArea)
+        dtArea.Load(drArea)
 
         ReOpenCon(cn)
 
@@ -66,7 +65,7 @@ Public Class OpeningBalanceStyleColRPT
         cmd.ExecuteNonQuery()
 
         ' iCount is Short, so more than 32,767 areas would overflow it.
-        For iCount = 1 To dtUpto.Rows.Count
+        For iCount = 1 To dtArea.Rows.Count
             ReOpenCon(cn)
 
             With cmd
@@ -78,7 +77,7 @@ Public Class OpeningBalanceStyleColRPT
                 .Parameters.Clear()
                 ' The heading joins number and name, e.g. AreaNo 3 and AreaName "North" give
                 ' "3-North".
-                .Parameters.AddWithValue("@PartyName", dtUpto.Rows.Item(iCount - 1).Item("AreaNo") & "-" & dtUpto.Rows.Item(iCount - 1).Item("AreaName"))
+                .Parameters.AddWithValue("@PartyName", dtArea.Rows.Item(iCount - 1).Item("AreaNo") & "-" & dtArea.Rows.Item(iCount - 1).Item("AreaName"))
 
                 .ExecuteNonQuery()
 
@@ -97,7 +96,7 @@ Public Class OpeningBalanceStyleColRPT
                                                         "where (OpBalance>0 or AddSubs>0) and AreaNo=?" & _
                                                         " order by PartyId", cn)
                 End If
-                cmd.Parameters.AddWithValue("@AreaNo", dtUpto.Rows(iCount - 1).Item("AreaNo"))
+                cmd.Parameters.AddWithValue("@AreaNo", dtArea.Rows(iCount - 1).Item("AreaNo"))
                 ReOpenCon(cn)
                 Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
                 Dim icmd As OleDb.OleDbCommand
@@ -226,9 +225,9 @@ Public Class OpeningBalanceStyleColRPT
                 ' 49..95 go in the right column at y = 100 + 20*(i-47) (140 to 1060), so the right
                 ' column holds 47 rows and starts one row lower.
                 If i <= 48 Then
-                    Dim k1 As Integer = 100 + (i * 20)
+                    Dim RowY As Integer = 100 + (i * 20)
 
-                    args.Graphics.DrawLine(Pens.Gray, 70, k1, 410, k1)
+                    args.Graphics.DrawLine(Pens.Gray, 70, RowY, 410, RowY)
 
                     If Not (IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"))) Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), New System.Drawing.Font("Tahoma", 10, FontStyle.Regular), _
@@ -265,9 +264,9 @@ Public Class OpeningBalanceStyleColRPT
                     RowIndex = RowIndex + 1
 
                 Else
-                    Dim k1 As Integer = 100 + ((i - 47) * 20)
+                    Dim RowY As Integer = 100 + ((i - 47) * 20)
 
-                    args.Graphics.DrawLine(Pens.Gray, 415, k1, 760, k1)
+                    args.Graphics.DrawLine(Pens.Gray, 415, RowY, 760, RowY)
                     If Not (IsDBNull(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"))) Then
                         args.Graphics.DrawString(dtRepMain.Rows(RowIndex).Item("PartyUniqueId"), New System.Drawing.Font("Tahoma", 10, FontStyle.Regular), _
                                                               System.Drawing.Brushes.Black, 420, 100 + (i - 47) * 20)

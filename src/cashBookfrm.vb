@@ -81,32 +81,32 @@ Friend Class cashBookfrm
             End If
             cmd = New OleDb.OleDbCommand("SELECT b.PartyName as Particulars, a.ColAmount as Debit FROM CMCollection a,PartyDetails b where a.PartyUniqueId=b.PartyUniqueId and a.Coldate = ?", cn)
             cmd.Parameters.Add("@dt", OleDb.OleDbType.Date).Value = dt.Date
-            Dim dtr_menu As OleDb.OleDbDataReader
-            dtr_menu = cmd.ExecuteReader
+            Dim dtrCollections As OleDb.OleDbDataReader
+            dtrCollections = cmd.ExecuteReader
             ' Serial numbers restart at 1 for each day's collections and again for its expenses.
             CountS = 1
-            While dtr_menu.Read
+            While dtrCollections.Read
                 DG.Rows.Add(1)
                 DG.Rows(DG.Rows.Count - 1).Cells("S.No").Value = CountS
-                DG.Rows(DG.Rows.Count - 1).Cells("Particulars").Value = "MC  " & dtr_menu("Particulars")
-                DG.Rows(DG.Rows.Count - 1).Cells("Debit").Value = dtr_menu("Debit")
+                DG.Rows(DG.Rows.Count - 1).Cells("Particulars").Value = "MC  " & dtrCollections("Particulars")
+                DG.Rows(DG.Rows.Count - 1).Cells("Debit").Value = dtrCollections("Debit")
                 CountS += 1
             End While
             ReOpenCon(cn)
 
             cmd = New OleDb.OleDbCommand("select BillDet,Amt from expenses where exdate= ?", cn)
             cmd.Parameters.Add("@dt", OleDb.OleDbType.Date).Value = dt.Date
-            Dim DRr As OleDb.OleDbDataReader
-            DRr = cmd.ExecuteReader
+            Dim dtrExpenses As OleDb.OleDbDataReader
+            dtrExpenses = cmd.ExecuteReader
             CountS = 1
-            While DRr.Read
+            While dtrExpenses.Read
                 DG.Rows.Add(1)
                 DG.Rows(DG.Rows.Count - 1).Cells("S.No").Value = CountS
-                DG.Rows(DG.Rows.Count - 1).Cells("Particulars").Value = DRr("BillDet")
-                DG.Rows(DG.Rows.Count - 1).Cells("Credit").Value = DRr("Amt")
+                DG.Rows(DG.Rows.Count - 1).Cells("Particulars").Value = dtrExpenses("BillDet")
+                DG.Rows(DG.Rows.Count - 1).Cells("Credit").Value = dtrExpenses("Amt")
                 CountS += 1
             End While
-            DRr.Close()
+            dtrExpenses.Close()
 
             cmd = New OleDb.OleDbCommand("select sum(Amt) as Credit  from Expenses where Exdate<= ?", cn)
             cmd.Parameters.Add("@dt", OleDb.OleDbType.Date).Value = dt.Date
